@@ -1,0 +1,25 @@
+''' <summary>
+''' Debug output and error reports.
+''' </summary>
+Public Module _Debug
+
+    Public Sub Print_(ByVal ParamArray lines() As String)
+        For Each line As String In lines
+            Debug.Print(line)
+        Next
+    End Sub
+
+    Public Sub PrintError_(ByVal ParamArray lines() As String)
+        For Each line As String In lines
+            Console.Error.WriteLine(line)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Reports an error: writes it to the error output with its stack trace.
+    ''' </summary>
+    Public Sub ReportError(ByVal ex As Exception, ByVal title As String)
+        PrintError_(Date.Now.ToString & " " & title, ex.ToString)
+    End Sub
+
+End Module
