@@ -16,7 +16,7 @@ Namespace QubeVuWebService
      System.Diagnostics.DebuggerStepThroughAttribute(),
      System.ComponentModel.DesignerCategoryAttribute("code")>
     Public Class QVDeviceInfo
-        Inherits iDimension.QubeVuWebService.QVServiceResponse
+        Inherits Global.iDimension.QubeVuWebService.QVServiceResponse
 
         ''' <summary>
         ''' The XML serializer fills this field only through the public property below. A property
@@ -59,7 +59,7 @@ Namespace QubeVuWebService
      System.Diagnostics.DebuggerStepThroughAttribute(),
      System.ComponentModel.DesignerCategoryAttribute("code")>
     Public Class QVSystemTime
-        Inherits iDimension.QubeVuWebService.QVServiceResponse
+        Inherits Global.iDimension.QubeVuWebService.QVServiceResponse
 
         Private formatField As String
 
