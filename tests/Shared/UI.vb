@@ -1,4 +1,5 @@
 Imports System.Collections.Generic
+Imports System.Linq
 Imports System.Windows.Forms
 
 <Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
@@ -53,6 +54,8 @@ Public Module UI
                 steps.Dequeue()
                 If [step].Item2 IsNot Nothing Then [step].Item2.Invoke(f)
                 Dim found = f.Controls.Find([step].Item3, True)
+                ' A MessageBox's buttons have no names: find them by their text.
+                If found.Length = 0 Then found = f.Controls.Cast(Of Control).Where(Function(c) c.Text = [step].Item3).ToArray()
                 If found.Length > 0 Then
                     DirectCast(found(0), IButtonControl).PerformClick()
                 Else
