@@ -84,7 +84,7 @@ Public Module RaldeVia_DropOffPackagesDb
     End Function 'is_exists
 
     Public Function Execute(ByVal sql2exe As String, ByRef rowsAffected As Integer) As Boolean
-      Dim isExecuted As Boolean = execute_cmd(sql2exe)
+      Dim isExecuted As Boolean = execute_cmd(sql2exe, rowsAffected)
       Return isExecuted
     End Function 'execute
 
