@@ -1,6 +1,7 @@
 ' Part of the OleDb stand-in (see OleDbConnection.vb): Jet's text driver. On a connection with
 ' Extended Properties "text;HDR=Yes;FMT=Delimited" the Data Source is a folder and each comma-delimited
-' file in it is a table named by its file name ([cases.csv]); the first line holds the column names.
+' file in it is a table named by its file name ([cases.csv]); the first line holds the column names
+' and an empty field is Null.
 ' A file the SQL names is read into the connection's in-memory database before the SQL runs.
 Imports System.IO
 Imports System.Text.RegularExpressions
@@ -49,7 +50,7 @@ Namespace System.Data.OleDb
                         Dim fields() As String = parser.ReadFields()
                         Using cmd As New SqliteCommand("INSERT INTO [" & table & "] VALUES (" & String.Join(", ", values) & ")", conn.TextDb)
                             For i As Integer = 0 To header.Length - 1
-                                cmd.Parameters.Add(New SqliteParameter(values(i), If(i < fields.Length, CObj(fields(i)), DBNull.Value)))
+                                cmd.Parameters.Add(New SqliteParameter(values(i), If(i < fields.Length AndAlso fields(i).Length > 0, CObj(fields(i)), DBNull.Value)))
                             Next
                             cmd.ExecuteNonQuery()
                         End Using
