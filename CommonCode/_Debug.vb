@@ -16,10 +16,12 @@ Public Module _Debug
     End Sub
 
     ''' <summary>
-    ''' Reports an error: writes it to the error output with its stack trace.
+    ''' Reports an error: writes it to the error output with its stack trace and mails it from
+    ''' _Email.EmailFrom to the support address.
     ''' </summary>
     Public Sub ReportError(ByVal ex As Exception, ByVal title As String)
         PrintError_(Date.Now.ToString & " " & title, ex.ToString)
+        _Email.send_ErrorReport(ex, title)
     End Sub
 
 End Module

@@ -10,6 +10,27 @@ Public Module _Printers
         Return settings.PrinterName
     End Function
 
+    ''' <summary>
+    ''' Makes printerName the system's default printer (CUPS: lpoptions -d). A name CUPS does not
+    ''' know leaves the default as it was; the reason goes to the error output.
+    ''' </summary>
+    Public Sub Set_DefaultPrinter(ByVal printerName As String)
+        Try
+            Dim info As New ProcessStartInfo("lpoptions", "-d """ & printerName & """")
+            info.UseShellExecute = False
+            info.RedirectStandardOutput = True
+            info.RedirectStandardError = True
+            Using p As Process = Process.Start(info)
+                p.StandardOutput.ReadToEnd()
+                Dim errText As String = p.StandardError.ReadToEnd()
+                p.WaitForExit()
+                If 0 <> p.ExitCode Then _Debug.PrintError_("Set_DefaultPrinter(" & printerName & "): " & errText)
+            End Using
+        Catch ex As Exception
+            _Debug.PrintError_("Set_DefaultPrinter(" & printerName & "): " & ex.Message)
+        End Try
+    End Sub
+
     Public Function IsValid_PrinterName(ByVal printerName As String) As Boolean
         For Each installed As String In PrinterSettings.InstalledPrinters
             If installed = printerName Then Return True
