@@ -84,7 +84,7 @@ Public Partial Class Gateway
             ' conversion returns False, the request is never sent.
             Dim shipment As New CommonShip._baseShipment
             If CommonShip.VB62DotNet.Convert_baseShipmentClass(vb6_shipment, shipment) Then
-                If UPSWeb._UPSWeb.Process_ShipAPackage(vb6_UPSSetup, shipment, vb6_response) Then
+                If UPSWeb2._UPSWeb.Process_ShipAPackage(vb6_UPSSetup, shipment, vb6_response) Then
                     flag = True
                 End If
             End If
@@ -106,10 +106,10 @@ Public Partial Class Gateway
         Dim flag As Boolean = False
 
         Try
-            Dim objSetup As New UPSWeb.UPSSetupData
+            Dim objSetup As New UPSWeb2.UPSSetupData
 
             ' vb6_trackingNo is ByRef, so a value the callee writes reaches the VB6 caller.
-            If UPSWeb._UPSWeb.Process_VoidAPackage(vb6_UPSSetup, vb6_packageID, vb6_trackingNo) Then
+            If UPSWeb2._UPSWeb.Process_VoidAPackage(vb6_UPSSetup, vb6_packageID, vb6_trackingNo) Then
                 flag = True
             End If
 
@@ -132,7 +132,7 @@ Public Partial Class Gateway
         Try
             Dim shipment As New CommonShip._baseShipment
             If CommonShip.VB62DotNet.Convert_baseShipmentClass(vb6_shipment, shipment) Then
-                If UPSWeb._UPSWeb.Process_TimeInTransit(vb6_UPSSetup, shipment, vb6_response) Then
+                If UPSWeb2._UPSWeb.Process_TimeInTransit(vb6_UPSSetup, shipment, vb6_response) Then
                     flag = True
                 End If
             End If
@@ -154,7 +154,7 @@ Public Partial Class Gateway
 
         Try
             Dim responsestring As String = String.Empty
-            If UPSWeb._UPSWeb.Process_Registration(vb6_UPSSetup, vb6_Storeowner, responsestring) Then
+            If UPSWeb2._UPSWeb.Process_Registration(vb6_UPSSetup, vb6_Storeowner, responsestring) Then
                 flag = True
             End If
 
