@@ -2,6 +2,7 @@ Imports CommonShip
 Imports FedExWeb
 
 ''' <summary>Submit_AddressValidation and its form, closed as a user would, against stubs/FedExWeb.</summary>
+<Collection("FedEx")>
 Public Class AddressValidationTests
 
     Private ReadOnly setup As New FedExSetup

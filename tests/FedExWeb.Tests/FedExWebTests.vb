@@ -3,6 +3,7 @@ Imports CommonShip._Enums
 Imports FedExWeb
 
 ''' <summary>004's jobs through _FedExWeb's own calls, as the Gateway makes them, against stubs/FedExWeb.</summary>
+<Collection("FedEx")>
 Public Class FedExWebTests
 
     Private ReadOnly setup As New FedExSetup

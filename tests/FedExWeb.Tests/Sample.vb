@@ -18,38 +18,51 @@ End Class
 
 ''' <summary>
 ''' The FedEx stand-in (stubs/FedExWeb) on the port the settings name, 127.0.0.1:8101: .ci/services
-''' starts it; started here when it is not running.
+''' starts it; when it is not running, the tests start it and stop it when they end.
 ''' </summary>
-Public Module Sample
+Public Class StandIn
+    Implements IDisposable
 
-    Private standIn As Process
+    Private ReadOnly started As Process
 
-    Public Sub Connect(ByVal setup As FedExSetup)
-        If standIn Is Nothing AndAlso Not Answers() Then
+    Public Sub New()
+        Try
+            Using c As New Net.Sockets.TcpClient("127.0.0.1", 8101)
+            End Using
+        Catch ex As Net.Sockets.SocketException
             Dim dir As String = AppDomain.CurrentDomain.BaseDirectory
             Do Until IO.File.Exists(IO.Path.Combine(dir, "stubs/FedExWeb/fedex.py"))
                 dir = IO.Path.GetDirectoryName(dir.TrimEnd("/"c))
             Loop
-            standIn = Process.Start(New ProcessStartInfo("python3", """" & dir & "/stubs/FedExWeb/fedex.py""") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-            standIn.StandardOutput.ReadLine()
-            AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() standIn.Kill()
+            started = Process.Start(New ProcessStartInfo("python3", """" & dir & "/stubs/FedExWeb/fedex.py""") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            started.StandardOutput.ReadLine()
+        End Try
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If started IsNot Nothing Then
+            started.Kill()
+            started.WaitForExit()
         End If
+    End Sub
+End Class
+
+<CollectionDefinition("FedEx")>
+Public Class FedExCollection
+    Implements ICollectionFixture(Of StandIn)
+End Class
+
+''' <summary>Samples and the setup every test starts from.</summary>
+Public Module Sample
+
+    ''' <summary>Reads the setup as the Gateway does; the provider's credential, which the settings
+    ''' leave empty, is set as a developer would.</summary>
+    Public Sub Connect(ByVal setup As FedExSetup)
         IO.Directory.CreateDirectory(setup.LabelFilePath)
         Assert.True(FedEx_Data2XML.Convert_VB6Setup2DotNetObject(setup))
-        ' The provider's own credential, which the settings leave empty.
         FedEx_Data2XML.Web_CspCredential_Key = "ProviderKey00001"
         FedEx_Data2XML.Web_CspCredential_Pass = "ProviderPassword"
     End Sub
-
-    Private Function Answers() As Boolean
-        Try
-            Using c As New Net.Sockets.TcpClient("127.0.0.1", 8101)
-                Return True
-            End Using
-        Catch ex As Exception
-            Return False
-        End Try
-    End Function
 
     Public Function Contact(ByVal company As String, ByVal addr1 As String, ByVal city As String, ByVal state As String, ByVal zip As String, ByVal countryCode As String, ByVal tel As String) As _baseContact
         Return New _baseContact With {.CompanyName = company, .FName = "Pat", .LName = "Sample", .Addr1 = addr1, .Addr2 = "",
