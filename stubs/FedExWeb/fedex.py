@@ -192,6 +192,24 @@ def services(shipment):
     return found
 
 
+ONE_RATE = ["FIRST_OVERNIGHT", "PRIORITY_OVERNIGHT", "STANDARD_OVERNIGHT", "FEDEX_2_DAY_AM", "FEDEX_2_DAY",
+            "FEDEX_EXPRESS_SAVER"]
+
+
+def one_rate_refusal(shipment):
+    """None when the shipment may go One Rate (US domestic, FedEx packaging, up to 50 lb), else why not."""
+    if "FEDEX_ONE_RATE" not in [n.text for n in findall(shipment, "SpecialServicesRequested/SpecialServiceTypes")]:
+        return None
+    if not text(shipment, "Shipper/Address/CountryCode") == text(shipment, "Recipient/Address/CountryCode") == "US":
+        return "FedEx One Rate is for shipments within the U.S. only."
+    if text(shipment, "PackagingType", "YOUR_PACKAGING") == "YOUR_PACKAGING":
+        return "FedEx One Rate requires FedEx packaging."
+    weight = number(shipment, "TotalWeight/Value") * (2.2046 if text(shipment, "TotalWeight/Units") == "KG" else 1)
+    if weight > 50:
+        return "FedEx One Rate packages may weigh up to 50 lb."
+    return None
+
+
 def ship_date(shipment):
     try:
         return datetime.datetime.fromisoformat(text(shipment, "ShipTimestamp")[:19])
@@ -221,15 +239,20 @@ RATE = "http://fedex.com/ws/rate/v18"
 def get_rates(req):
     check_credentials(req)
     shipment = find(req, "RequestedShipment")
+    refusal = one_rate_refusal(shipment)
+    if refusal:
+        return reply(RATE, "RateReply", head(req, "ERROR", [notification("ERROR", "868", refusal, "crs")]))
+    one_rate = "FEDEX_ONE_RATE" in [n.text for n in findall(shipment, "SpecialServicesRequested/SpecialServiceTypes")]
     details = []
-    for service in services(shipment):
+    for service in (ONE_RATE if one_rate else services(shipment)):
         days, when = commit(service, shipment)
         if when is None:
             c = el("CommitDetails", el("ServiceType", service), el("TransitTime", DAYS[days - 1]))
         else:
             c = el("CommitDetails", el("ServiceType", service),
                    el("CommitTimestamp", when.isoformat()), el("DayOfWeek", WEEKDAY[when.weekday()]))
-        details.append(el("RateReplyDetails", el("ServiceType", service), c))
+        details.append(el("RateReplyDetails", el("ServiceType", service),
+                          el("AppliedOptions", "FEDEX_ONE_RATE") if one_rate else None, c))
     if not details:
         return reply(RATE, "RateReply", head(req, "ERROR", [notification(
             "ERROR", "556", "There are no valid services available.", "crs")]))
@@ -303,8 +326,9 @@ def alerts(shipment, source):
     return notes
 
 
-def completed_shipment(shipment, items, master, source):
-    """CompletedShipmentDetail for the given line items; returns (xml, tracking numbers)."""
+def completed_shipment(shipment, items, master, labels=True):
+    """CompletedShipmentDetail for the given line items (with their labels); returns (xml, tracking
+    numbers). A line item that carries a tracking number keeps it."""
     service = text(shipment, "ServiceType")
     days, when = commit(service, shipment)
     if when is None:
@@ -319,7 +343,7 @@ def completed_shipment(shipment, items, master, source):
         numbers.append(tracking)
         packages.append(el("CompletedPackageDetails", el("SequenceNumber", text(item, "SequenceNumber", "1")),
                            el("TrackingIds", el("TrackingIdType", "FEDEX"), el("TrackingNumber", tracking)),
-                           label(shipment, item, tracking)))
+                           label(shipment, item, tracking) if labels else None))
     master = master or numbers[0]
     us = text(shipment, "Shipper/Address/CountryCode") == text(shipment, "Recipient/Address/CountryCode") == "US"
     detail = el("CompletedShipmentDetail", el("UsDomestic", "true" if us else "false"),
@@ -332,12 +356,15 @@ def completed_shipment(shipment, items, master, source):
 def process_shipment(req):
     check_credentials(req)
     shipment = find(req, "RequestedShipment")
+    refusal = one_rate_refusal(shipment)
+    if refusal:
+        return reply(SHIP, "ProcessShipmentReply", head(req, "ERROR", [notification("ERROR", "868", refusal, "ship")]))
     master = text(shipment, "MasterTrackingId/TrackingNumber")
     if master and master not in shipments:
         return reply(SHIP, "ProcessShipmentReply", head(req, "ERROR", [notification(
             "ERROR", "3085", "Master tracking number %s was not found." % master, "ship")]))
     detail, numbers = completed_shipment(shipment, findall(shipment, "RequestedPackageLineItems"),
-                                         master, "ship")
+                                         master)
     for n in numbers:
         shipments[n] = master or numbers[0]
     notes = [notification("SUCCESS", "0000", "Success", "ship")] + alerts(shipment, "ship")
@@ -359,6 +386,108 @@ def delete_shipment(req):
         del shipments[tracking]
     return reply(SHIP, "ShipmentReply", head(req, "SUCCESS", [notification(
         "SUCCESS", "0000", "Shipment %s deleted." % tracking, "ship")]))
+
+
+# ---- openship/v9 --------------------------------------------------------------------------
+OPEN = "http://fedex.com/ws/openship/v9"
+
+
+def open_reply(req, name, message, body=""):
+    return reply(OPEN, name, head(req, "SUCCESS", [notification("SUCCESS", "0000", message, "ship")]) + body)
+
+
+def open_refused(req, name, message):
+    return reply(OPEN, name, head(req, "ERROR", [notification("ERROR", "7012", message, "ship")]))
+
+
+def open_shipment(req):
+    """The open shipment the request's index names, or None."""
+    check_credentials(req)
+    return open_shipments.get(text(req, "Index"))
+
+
+def new_packages(shipment, items):
+    """Gives each line item a tracking number (as a TrackingId child) and returns them by number."""
+    added = {}
+    for item in items:
+        tracking = made(text(shipment, "Recipient/Address/PostalCode"), text(item, "SequenceNumber"), digits=12)
+        t = ET.SubElement(item, "TrackingId")
+        ET.SubElement(t, "TrackingNumber").text = tracking
+        added[tracking] = item
+    return added
+
+
+def create_open_shipment(req):
+    check_credentials(req)
+    index = text(req, "Index")
+    if not index or index in open_shipments:
+        return open_refused(req, "CreateOpenShipmentReply", "Open shipment index %s is missing or in use." % index)
+    shipment = find(req, "RequestedShipment")
+    packages = new_packages(shipment, findall(shipment, "RequestedPackageLineItems"))
+    open_shipments[index] = {"shipment": shipment, "packages": packages}
+    detail, _ = completed_shipment(shipment, list(packages.values()), None, labels=False)
+    return open_reply(req, "CreateOpenShipmentReply", "Open shipment %s created." % index, detail)
+
+
+def add_packages(req):
+    o = open_shipment(req)
+    if o is None:
+        return open_refused(req, "AddPackagesToOpenShipmentReply", "Open shipment %s was not found." % text(req, "Index"))
+    added = new_packages(o["shipment"], findall(req, "RequestedPackageLineItems"))
+    o["packages"].update(added)
+    detail, _ = completed_shipment(o["shipment"], list(added.values()), None, labels=False)
+    return open_reply(req, "AddPackagesToOpenShipmentReply", "%d package(s) added." % len(added), detail)
+
+
+def modify_package(req):
+    o = open_shipment(req)
+    tracking = text(req, "TrackingId/TrackingNumber")
+    if o is None or tracking not in o["packages"]:
+        return open_refused(req, "ModifyPackageInOpenShipmentReply", "Package %s of open shipment %s was not found."
+                            % (tracking, text(req, "Index")))
+    item = find(req, "RequestedPackageLineItem")
+    t = ET.SubElement(item, "TrackingId")
+    ET.SubElement(t, "TrackingNumber").text = tracking
+    o["packages"][tracking] = item
+    detail, _ = completed_shipment(o["shipment"], [item], None, labels=False)
+    return open_reply(req, "ModifyPackageInOpenShipmentReply", "Package %s modified." % tracking, detail)
+
+
+def delete_packages(req):
+    o = open_shipment(req)
+    numbers = [n.text for n in findall(req, "TrackingIds/TrackingNumber")]
+    if o is None or not numbers or any(n not in o["packages"] for n in numbers):
+        return open_refused(req, "DeletePackagesFromOpenShipmentReply", "Packages %s of open shipment %s were not found."
+                            % (", ".join(n or "" for n in numbers), text(req, "Index")))
+    for n in numbers:
+        del o["packages"][n]
+    return open_reply(req, "DeletePackagesFromOpenShipmentReply", "%d package(s) deleted." % len(numbers))
+
+
+def confirm_open_shipment(req):
+    o = open_shipment(req)
+    if o is None or not o["packages"]:
+        return open_refused(req, "ConfirmOpenShipmentReply", "Open shipment %s was not found or has no packages."
+                            % text(req, "Index"))
+    shipment = o["shipment"]
+    spec = find(req, "LabelSpecification")
+    if spec is not None:
+        old = find(shipment, "LabelSpecification")
+        if old is not None:
+            shipment.remove(old)
+        shipment.append(spec)
+    detail, numbers = completed_shipment(shipment, list(o["packages"].values()), None)
+    for n in numbers:
+        shipments[n] = numbers[0]
+    del open_shipments[text(req, "Index")]
+    return open_reply(req, "ConfirmOpenShipmentReply", "Open shipment %s confirmed." % text(req, "Index"), detail)
+
+
+def delete_open_shipment(req):
+    if open_shipment(req) is None:
+        return open_refused(req, "DeleteOpenShipmentReply", "Open shipment %s was not found." % text(req, "Index"))
+    del open_shipments[text(req, "Index")]
+    return open_reply(req, "DeleteOpenShipmentReply", "Open shipment %s deleted." % text(req, "Index"))
 
 
 # ---- addressvalidation/v4 ------------------------------------------------------------------
@@ -423,7 +552,11 @@ def address_validation(req):
 OPERATIONS = {"RegisterWebUserRequest": register_web_user, "SubscriptionRequest": subscription,
               "VersionCaptureRequest": version_capture, "ProcessShipmentRequest": process_shipment,
               "DeleteShipmentRequest": delete_shipment, "RateRequest": get_rates,
-              "AddressValidationRequest": address_validation}
+              "AddressValidationRequest": address_validation,
+              "CreateOpenShipmentRequest": create_open_shipment, "AddPackagesToOpenShipmentRequest": add_packages,
+              "ModifyPackageInOpenShipmentRequest": modify_package,
+              "DeletePackagesFromOpenShipmentRequest": delete_packages,
+              "ConfirmOpenShipmentRequest": confirm_open_shipment, "DeleteOpenShipmentRequest": delete_open_shipment}
 
 
 def fault(reason):
