@@ -7,7 +7,7 @@ Public Class PrinterSetup
     Private Sub PrinterSetup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Try
-            With _PrinterSetup
+            With New With {.job = _PrinterSetup.job}
                 ' Cleared on every load, so closing the dialog any way other than Apply leaves the
                 ' job flagged as not applied.
                 .job.IsApplySettings = False
