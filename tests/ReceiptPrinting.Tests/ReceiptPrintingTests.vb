@@ -84,6 +84,18 @@ Public Class ReceiptPrintingTests
     End Sub
 
     <Fact>
+    Public Sub PrintFile_WithoutTheFile_SaysSo_AndLeavesTheDefaultPrinter()
+        Environment.CurrentDirectory = IO.Path.GetTempPath()
+        Dim defaultPrinter As String = CommonCode._Printers.Get_DefaultPrinter()
+        Dim shown As String = Nothing
+        UI.OnForm("MessageBoxForm", Sub(f) shown = f.Text, "OK")
+        ClickOnTest("Button2")
+        Assert.Equal(0, UI.Pending)
+        Assert.Equal("Failed to read file...", shown)
+        Assert.Equal(defaultPrinter, CommonCode._Printers.Get_DefaultPrinter())
+    End Sub
+
+    <Fact>
     Public Sub PreviewFile_ShowsTheFile_AndItsPrintButtonPrintsIt()
         Dim marker As String = "Preview " & Guid.NewGuid().ToString("N").Substring(0, 8)
         WriteClosingDrawer("Closing Drawer" & vbCrLf & marker)
@@ -94,6 +106,15 @@ Public Class ReceiptPrintingTests
         Assert.Equal(0, UI.Pending)
         Assert.Contains(marker, shown)
         Assert.Contains("Closing Drawer", PrintedPdf(since, marker))
+    End Sub
+
+    <Fact>
+    Public Sub DirectPrint_PrintsTheSampleReceipt()
+        Dim since As Date = Date.Now
+        ClickOnTest("cmdDirectPrint")
+        Dim printed As String = PrintedPdf(since, "1Z1140380392635991")
+        Assert.Contains("Sales Receipt", printed)
+        Assert.Contains("Description", printed)
     End Sub
 
     <Fact>
