@@ -112,9 +112,9 @@ Public Class ReceiptPrintingTests
     Public Sub DirectPrint_PrintsTheSampleReceipt()
         Dim since As Date = Date.Now
         ClickOnTest("cmdDirectPrint")
-        Dim printed As String = PrintedPdf(since, "1Z1140380392635991")
+        Dim printed As String = PrintedPdf(since, "Item# ")
         Assert.Contains("Sales Receipt", printed)
-        Assert.Contains("Description", printed)
+        Assert.Contains("JD(s)", printed)
     End Sub
 
     <Fact>
