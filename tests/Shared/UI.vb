@@ -57,7 +57,9 @@ Public Module UI
                 ' A MessageBox's buttons have no names: find them by their text.
                 If found.Length = 0 Then found = f.Controls.Cast(Of Control).Where(Function(c) c.Text = [step].Item3).ToArray()
                 If found.Length > 0 Then
-                    DirectCast(found(0), IButtonControl).PerformClick()
+                    ' Posted, not run here: a click that opens a modal window would block this tick
+                    ' (Mono runs no tick of a timer whose Tick handler has not returned).
+                    f.BeginInvoke(New MethodInvoker(AddressOf DirectCast(found(0), IButtonControl).PerformClick))
                 Else
                     f.Close()
                 End If
