@@ -104,6 +104,11 @@ CREATE TABLE CarrierIntegrationMatrix ([CarrierID] INTEGER DEFAULT 0, [Integrato
 -- E-mail notifications (EmailNotificationsDb)
 CREATE TABLE Notifications ([NotificationID] INTEGER PRIMARY KEY AUTOINCREMENT, [FileName] TEXT COLLATE NOCASE,
   [EmailSubject] TEXT COLLATE NOCASE);
+-- One row for each notice that ships in 003_EmailNotification's Notifications folder.
+INSERT INTO Notifications ([FileName], [EmailSubject]) VALUES ('You have a package in your Mailbox.rtf', 'You have a package in your Mailbox'),
+  ('You have a letter in your Mailbox.rtf', 'You have a letter in your Mailbox'), ('Your Receipt is Attached.rtf', 'Your Receipt is Attached'),
+  ('You have a package in your Mailbox.txt', 'Package in your Mailbox'), ('Your Statement is Attached.rtf', 'Your Statement is Attached'),
+  ('Your Mailbox Statement is Attached.rtf', 'Your Mailbox Statement is Attached');
 
 -- Drop-off packages (RaldeVia_DropOffPackagesDb)
 CREATE TABLE DropOff_Packages ([TrackingNo] TEXT COLLATE NOCASE, [ManifestDate] DATETIME,

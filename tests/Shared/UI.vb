@@ -38,6 +38,21 @@ Public Module UI
         If tick IsNot Nothing Then tick.Stop()
     End Sub
 
+    ''' <summary>
+    ''' Clicks the button named name on form f from a timer of its own, once the step is over, so that
+    ''' a modal window it opens is closed by the next steps (a timer doesn't tick inside its own Tick;
+    ''' BeginInvoke would run the click in another context, where My.Forms holds other forms).
+    ''' </summary>
+    Public Sub Click(ByVal f As Form, ByVal name As String)
+        Dim button As IButtonControl = Find(Of Control)(f, name)
+        Dim later As New Timer With {.Interval = 1}
+        AddHandler later.Tick, Sub()
+                                   later.Dispose()
+                                   button.PerformClick()
+                               End Sub
+        later.Start()
+    End Sub
+
     ''' <summary>The control named name on form f, found at any depth.</summary>
     Public Function Find(Of T As Control)(ByVal f As Form, ByVal name As String) As T
         Return DirectCast(f.Controls.Find(name, True)(0), T)
@@ -53,6 +68,8 @@ Public Module UI
             If f.Visible AndAlso (f.Name = [step].Item1 OrElse f.GetType().Name = [step].Item1) Then
                 steps.Dequeue()
                 If [step].Item2 IsNot Nothing Then [step].Item2.Invoke(f)
+                ' No button: the act clicked (UI.Click) or closed what it needed.
+                If [step].Item3 Is Nothing Then Return
                 Dim found = f.Controls.Find([step].Item3, True)
                 ' A MessageBox's buttons have no names: find them by their text.
                 If found.Length = 0 Then found = f.Controls.Cast(Of Control).Where(Function(c) c.Text = [step].Item3).ToArray()
