@@ -51,7 +51,12 @@ Public Module _Files
     ''' <summary>Opens the file with the program the system associates with it.</summary>
     Public Sub Run_File(ByVal path As String, ByVal showMsg As Boolean)
         Try
-            Process.Start(path)
+            If Environment.OSVersion.Platform = PlatformID.Unix Then
+                ' Mono opens no document by itself: the desktop's opener does.
+                Process.Start("xdg-open", """" & path.Replace("\", "/") & """")
+            Else
+                Process.Start(path)
+            End If
         Catch ex As Exception
             If showMsg Then _MsgBox.ErrorMessage(ex, "Failed to open file...", "")
         End Try
