@@ -66,4 +66,22 @@ Public Class AddressValidationTests
         Assert.Equal("H3Z2Y7", contact.Zip)
     End Sub
 
+    <Fact>
+    Public Sub DialAZip_ResubmitsAUsAddressThroughEndicia()
+        Dim contact = Sample.Contact("Shipping Co.", "200 Oak Avenue", "Alameda", "CA", "94501", "US", "")
+        Dim zip As String = Nothing, button As String = Nothing
+        UI.OnForm("AddressValidation", "cmdResubmit")
+        UI.OnForm("AddressValidation", Sub(f)
+                                           zip = Text(f, "txtVerifiedZip")
+                                           button = Text(f, "cmdResubmit")
+                                       End Sub, "cmdApply")
+        Assert.True(_FedExWeb.Submit_AddressValidation(contact))
+        Assert.Equal(0, UI.Pending)
+        ' Dial-A-ZIP gives the ZIP+4; the next resubmit would go to FedEx.
+        Assert.Matches("^94501-\d{4}$", zip)
+        Assert.Equal("FedEx Verify", button)
+        Assert.Equal(zip, contact.Zip)
+        Assert.Equal("200 Oak Ave", contact.Addr1)
+    End Sub
+
 End Class
