@@ -3,7 +3,8 @@
 ' Mono.Data.Sqlite; the Jet SQL sent to it is translated by JetSql.vb. A path with a drive letter
 ' (c:\Raldevia\RaldeVia.mdb) maps to $BACKEND_DRIVES/c/raldevia/raldevia.mdb (default ~/drives; Windows
 ' paths ignore case, so the mapped part is lower-cased). A file that does not exist yet is created with
-' the tables of DbSchema.sql, the schema that ships with 007_DbCode and is copied beside the programs.
+' the tables of DbSchema.sql, the schema that ships with 007_DbCode and is copied beside the programs,
+' and those of each DbSchema.<project>.sql another project ships beside it (MailBox's).
 ' With Extended Properties "text;..." the Data Source is a folder and its .csv/.txt files are tables.
 ' As with Jet, each reader and each write stands on its own: every command runs on its own SQLite
 ' connection to the file (write-ahead log), so a write is saved at once even while a reader is open.
@@ -79,7 +80,7 @@ Namespace System.Data.OleDb
                 m_file = source
                 Using db As SqliteConnection = Open_Sqlite()
                     If isNew Then
-                        Using cmd As New SqliteCommand(File.ReadAllText(schema), db)
+                        Using cmd As New SqliteCommand(SchemaText(schema), db)
                             cmd.ExecuteNonQuery()
                         End Using
                     End If
@@ -149,6 +150,17 @@ Namespace System.Data.OleDb
                 Return Path.Combine(root, (p(0) & "/" & p.Substring(2).TrimStart("/"c)).ToLowerInvariant)
             End If
             Return p
+        End Function
+
+        ''' <summary>DbSchema.sql, then each DbSchema.*.sql beside it.</summary>
+        Private Shared Function SchemaText(ByVal schema As String) As String
+            Dim text As String = File.ReadAllText(schema)
+            Dim others As String() = Directory.GetFiles(Path.GetDirectoryName(schema), "DbSchema.*.sql")
+            Array.Sort(others)
+            For Each more As String In others
+                text &= vbLf & File.ReadAllText(more)
+            Next
+            Return text
         End Function
 
         ''' <summary>DbSchema.sql beside the stand-in or the program, Nothing when neither has it.</summary>

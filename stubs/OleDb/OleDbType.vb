@@ -7,6 +7,7 @@ Namespace System.Data.OleDb
     Public Enum OleDbType
         [Integer] = 3
         [Double] = 5
+        [Date] = 7
         [Boolean] = 11
         VarChar = 200
     End Enum
