@@ -59,14 +59,14 @@ Public Class MailBoxTests
         UI.OnForm("MsgBoxOK", Sub(f) shown.Add(f.Text & ": " & UI.Find(Of Label)(f, "lblMsg").Text), "OK_Button")
     End Sub
 
-    Private Shared Sub Find(ByVal f As Form, ByVal mailboxNo As String)
-        UI.Find(Of TextBox)(f, "txtMailboxNo").Text = mailboxNo
-        UI.Click(f, "cmdFind")
+    ''' <summary>Looks up the mailbox in the package center.</summary>
+    Private Shared Sub Find(ByVal mailboxNo As String)
+        UI.OnForm("PackageProcessingCenter", Sub(f) UI.Find(Of TextBox)(f, "txtMailboxNo").Text = mailboxNo, "cmdFind")
     End Sub
 
     <Fact>
     Public Sub PackageCenter_KeepsThePackages_AndMailsTheHolderTheNoticeListingThem()
-        UI.OnForm("PackageProcessingCenter", Sub(f) Find(f, "101"), Nothing)
+        Find("101")
         UI.OnForm("PackageProcessingCenter",
                   Sub(f)
                       Assert.Equal("Ann Lee", UI.Find(Of Label)(f, "lblHolderName").Text)
@@ -77,8 +77,7 @@ Public Class MailBoxTests
                       UI.Find(Of Button)(f, "cmdAddPackage").PerformClick()
                       UI.Find(Of TextBox)(f, "txtTrackingNo").Text = "1Z298423984087"
                       UI.Find(Of Button)(f, "cmdAddPackage").PerformClick()
-                      UI.Click(f, "cmdSaveAndEmail")
-                  End Sub, Nothing)
+                  End Sub, "cmdSaveAndEmail")
         Answer()
         UI.OnForm("PackageProcessingCenter", "cmdClose")
         _MailboxPackage.Open_PackageProcessingCenter(storeDb, mboxDb, Path.Combine(folder, "Reports.mdb"), "clerk7")
@@ -112,8 +111,7 @@ Public Class MailBoxTests
                       Dim lv As ListView = UI.Find(Of ListView)(f, "lvBoxHolders")
                       Assert.Equal(2, lv.Items.Count)
                       lv.Items.Cast(Of ListViewItem).First(Function(i) i.SubItems(2).Text = annEmail).Selected = True
-                      UI.Click(f, "cmdEmailLetter")
-                  End Sub, Nothing)
+                  End Sub, "cmdEmailLetter")
         Answer()
         UI.OnForm("EmailBoxHolder", "cmdClose")
         _MailboxPackage.Open_EmailBoxHolder(storeDb, mboxDb, Path.Combine(folder, "Reports.mdb"), "clerk7")
@@ -127,15 +125,11 @@ Public Class MailBoxTests
 
     <Fact>
     Public Sub ExpiredOrUnknownMailbox_EndsInAMessage_NotAMail()
-        UI.OnForm("PackageProcessingCenter", Sub(f) Find(f, "102"), Nothing)
+        Find("102")
         Answer()
-        UI.OnForm("PackageProcessingCenter", Sub(f) Find(f, "999"), Nothing)
+        Find("999")
         Answer()
-        UI.OnForm("PackageProcessingCenter",
-                  Sub(f)
-                      Assert.False(UI.Find(Of GroupBox)(f, "grbPackage").Enabled)
-                      UI.Click(f, "cmdSaveAndEmail")
-                  End Sub, Nothing)
+        UI.OnForm("PackageProcessingCenter", Sub(f) Assert.False(UI.Find(Of GroupBox)(f, "grbPackage").Enabled), "cmdSaveAndEmail")
         Answer()
         UI.OnForm("PackageProcessingCenter", "cmdClose")
         _MailboxPackage.Open_PackageProcessingCenter(storeDb, mboxDb, Path.Combine(folder, "Reports.mdb"), "clerk7")
