@@ -142,12 +142,12 @@ Public Module _MailboxPackage
     Private Function load_Notice(ByVal fileName As String, ByRef rtf As String, ByRef subject As String) As Boolean
         Dim reader As OleDbDataReader = Nothing
         RaldeViaDb.Setup_GetAddress_StoreOwner(_EmailSetup.StoreOwner)
-        EmailNotificationsDb.path2db = gDBpath & "\EmailNotifications.mdb"
+        _EmailSetup.set_Folders(gDBpath)
         If EmailNotificationsDb.Read_Notification(fileName, reader) Then
             subject = _Convert.Null2DefaultValue(reader.Item("EmailSubject"), "")
         End If
         _Connection.CloseDataReader(reader)
-        Return _Files.ReadFile_ToEnd(gDBpath & "\Notifications\" & fileName, True, rtf)
+        Return _Files.ReadFile_ToEnd(_EmailSetup.NotificationsFolder & fileName, True, rtf)
     End Function
 
     ''' <summary>

@@ -28,7 +28,7 @@ Public Module _EmailSetup
     ''' Points the folders, the log and EmailNotificationsDb at the store's data folder, and copies
     ''' there each original notice the store doesn't have yet.
     ''' </summary>
-    Private Sub set_Folders(ByVal gDBpath As String)
+    Public Sub set_Folders(ByVal gDBpath As String)
         NotificationsFolder = gDBpath & "\Notifications\"
         ' CodeBase: where this program is installed, also when its host runs a shadow copy of it
         NotificationsBINFolder = IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(EmailSetup).Assembly.CodeBase).LocalPath), "Notifications") & IO.Path.DirectorySeparatorChar

@@ -30,10 +30,6 @@ Public Class MailBoxTests
         Assert.True(RaldeViaDb.execute_cmd("INSERT INTO Mailbox ([MailboxNumber], [Name], [EndDate], [Rented]) VALUES (102, 'Bob Old', #" & Date.Today.AddDays(-1).ToString("M/d/yyyy") & "#, True)"))
         Assert.True(RaldeViaDb.execute_cmd("INSERT INTO MBXNamesList ([MBX], [Name], [CID]) VALUES (101, '', 1)"))
         Assert.True(RaldeViaDb.execute_cmd("INSERT INTO MBXNamesList ([MBX], [Name], [CID]) VALUES (102, '', 2)"))
-        ' The store's own notices, as 003 keeps them in its data folder.
-        For Each notice As String In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Notifications"))
-            _Files.CopyFile_ToNewFolder(notice, Path.Combine(folder, "Notifications", Path.GetFileName(notice)), False)
-        Next
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
