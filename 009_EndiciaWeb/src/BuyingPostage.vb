@@ -29,8 +29,9 @@ Public Class BuyingPostage
             ' cmdApply_Click would reach a Nothing CertifiedIntermediary, so Add is disabled.
             If load_setupdata() Then
                 txtAccount.Text = request.CertifiedIntermediary.AccountID
-                ' Shows the last amount added as the default, formatted with "N".
-                txtAmountToAdd.Text = My.Settings.LastPostageAmountAdded.ToString("N")
+                ' Shows the last amount added as the default, without thousands separators (Val reads them
+                ' as the end of the number).
+                txtAmountToAdd.Text = My.Settings.LastPostageAmountAdded.ToString("F2")
 
                 ' The balance labels stay empty unless this status call succeeds.
                 If load_setupdata2accrequest() Then

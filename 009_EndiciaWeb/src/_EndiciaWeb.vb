@@ -1,4 +1,3 @@
-Imports CommonCode._Debug
 Imports CommonCode._Files
 Imports CommonCode._MsgBox
 Imports CommonCode._Printers

@@ -104,10 +104,13 @@ Public Module Input
         End Using
     End Sub
 
-    ''' <summary>Buys postage in the BuyingPostage form, as a user would, and returns the balance it shows.</summary>
+    ''' <summary>
+    ''' Buys postage in the BuyingPostage form, as a user would (amount Nothing: the amount the form
+    ''' proposes), and returns the balance it shows.
+    ''' </summary>
     Public Function BuyPostage(ByVal setup As _EndiciaSetup, ByVal amount As String, ByVal closeMessage As String) As String
         Dim balance As String = Nothing
-        UI.OnForm("BuyingPostage", Sub(f) UI.Find(Of TextBox)(f, "txtAmountToAdd").Text = amount, "cmdApply")
+        UI.OnForm("BuyingPostage", Sub(f) If amount IsNot Nothing Then UI.Find(Of TextBox)(f, "txtAmountToAdd").Text = amount, "cmdApply")
         UI.OnForm("MsgBoxOK", Sub(f) Assert.Contains(closeMessage, UI.Find(Of Label)(f, "lblMsg").Text), "OK_Button")
         UI.OnForm("BuyingPostage", Sub(f) balance = UI.Find(Of Label)(f, "lblPostageBalance").Text, "cmdExit")
         _EndiciaWeb.Open_BuyingPostageForm(setup)
