@@ -6,8 +6,17 @@ Imports System.IO
 ''' </summary>
 Public Module _Files
 
+    ''' <summary>
+    ''' The path as this system writes it: under Mono on Linux a "\" becomes "/" (MONO_IOMAP maps
+    ''' it only where a file is opened).
+    ''' </summary>
+    Private Function local_Path(ByVal path As String) As String
+        If Environment.OSVersion.Platform = PlatformID.Unix AndAlso path IsNot Nothing Then Return path.Replace("\", "/")
+        Return path
+    End Function
+
     Public Function IsFileExist(ByVal path As String, ByVal showMsg As Boolean) As Boolean
-        IsFileExist = Not String.IsNullOrEmpty(path) AndAlso File.Exists(path)
+        IsFileExist = Not String.IsNullOrEmpty(path) AndAlso File.Exists(local_Path(path))
         If Not IsFileExist AndAlso showMsg Then
             _MsgBox.ErrorMessage("File not found: " & path, "File not found...", "")
         End If
@@ -17,8 +26,8 @@ Public Module _Files
     Public Function Create_Folder(ByVal path As String, ByVal showMsg As Boolean) As Boolean
         Create_Folder = False
         Try
-            Directory.CreateDirectory(path)
-            Create_Folder = Directory.Exists(path)
+            Directory.CreateDirectory(local_Path(path))
+            Create_Folder = Directory.Exists(local_Path(path))
         Catch ex As Exception
             If showMsg Then _MsgBox.ErrorMessage(ex, "Failed to create folder...", "")
         End Try
@@ -28,6 +37,7 @@ Public Module _Files
     Public Function Delete_File(ByVal path As String, ByVal showMsg As Boolean) As Boolean
         Delete_File = False
         Try
+            path = local_Path(path)
             If File.Exists(path) Then File.Delete(path)
             Delete_File = Not File.Exists(path)
         Catch ex As Exception
@@ -39,6 +49,8 @@ Public Module _Files
     Public Function CopyFile_ToNewFolder(ByVal fromPath As String, ByVal toPath As String, ByVal overwrite As Boolean) As Boolean
         CopyFile_ToNewFolder = False
         Try
+            fromPath = local_Path(fromPath)
+            toPath = local_Path(toPath)
             Dim folder As String = Path.GetDirectoryName(Path.GetFullPath(toPath))
             If Not Directory.Exists(folder) Then Directory.CreateDirectory(folder)
             File.Copy(fromPath, toPath, overwrite)
@@ -53,7 +65,7 @@ Public Module _Files
         Try
             If Environment.OSVersion.Platform = PlatformID.Unix Then
                 ' Mono opens no document by itself: the desktop's opener does.
-                Process.Start("xdg-open", """" & path.Replace("\", "/") & """")
+                Process.Start("xdg-open", """" & local_Path(path) & """")
             Else
                 Process.Start(path)
             End If
