@@ -1,0 +1,157 @@
+Imports System.IO
+Imports DbCode
+Imports GarvoVia
+
+''' <summary>
+''' 008's reports and receipts as the Gateway calls them, on a store database made here: the reports through the
+''' Crystal stand-in (PDF, the CUPS queue "PDF", the viewer), the receipts through the local mail receiver.
+''' </summary>
+Public Class GarvoViaTests
+
+    Private Shared ReadOnly MailDir As String = Path.Combine(If(Environment.GetEnvironmentVariable("BACKEND_MAILDIR"), "/tmp/backend-mail"), "new")
+    Private Shared ReadOnly PrintDir As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+    Private ReadOnly dbPath As String = Path.Combine(Path.GetTempPath(), "garvovia-" & Guid.NewGuid.ToString("N") & ".mdb")
+
+    ''' <summary>The store: its mail settings and texts, invoice 1005 (two lines, one payment) and invoice 1006.</summary>
+    Public Sub New()
+        RaldeViaDb.path2db = dbPath
+        RaldeViaDb.execute_cmd("Insert Into [Setup] ([ID], [Email], [InvoiceStatement], [CouponText]) Values (1, 'store@mail.example', 'All sales are final.', 'Save 10% on your next visit.')")
+        RaldeViaDb.execute_cmd("Insert Into [Setup2] ([ID], [SMTPServerName], [SMTPServerPort], [SMTPServerEncrypted], [ReceiptOnOffOptions]) Values (1, '127.0.0.1', 2525, 0, '11')")
+        RaldeViaDb.execute_cmd("Insert Into Transactions (NumericInvoiceNumber, [SKU], [Desc], UnitPrice, [Qty], ExtPrice, STax) Values (1005, 'BOX-12', 'Box 12x12x12', 2.5, 2, 5, 0.41)")
+        RaldeViaDb.execute_cmd("Insert Into Transactions (NumericInvoiceNumber, [SKU], [Desc], UnitPrice, [Qty], ExtPrice, STax) Values (1005, 'TAPE-2', 'Packing tape', 3.75, 1, 3.75, 0.31)")
+        RaldeViaDb.execute_cmd("Insert Into Transactions (NumericInvoiceNumber, [SKU], [Desc], UnitPrice, [Qty], ExtPrice, STax) Values (1006, 'BOX-06', 'Box 6x6x6', 1.5, 1, 1.5, 0.12)")
+        RaldeViaDb.execute_cmd("Insert Into Payments (NumericInvoiceNumber, AcctName, SalesRep, [Date], [Time], [CardName], [Paid], [Payment]) Values (1005, 'Sample Customer', 'Ann', #1/5/2026#, #10:15:00#, 'VISA', 9.47, 'Credit Card')")
+    End Sub
+
+    Private Function Report(ByVal reportName As String, ByVal dataSource As String, ByVal formula As String) As _ReportObject
+        Return New _ReportObject With {.DatabasePath = dbPath, .PrinterName = "PDF", .ReportDataSource = dataSource, .NumberOfCopies = 1,
+                                       .ReportName = reportName, .ReportFormula = formula}
+    End Function
+
+    ''' <summary>The text of the file that shows up in folder after since (a mail, or a PDF read by pdftotext).</summary>
+    Private Function NewFile(ByVal folder As String, ByVal since As DateTime) As String
+        For i As Integer = 1 To 100
+            Dim found = New DirectoryInfo(folder).GetFiles().Where(Function(f) f.LastWriteTimeUtc >= since).OrderBy(Function(f) f.LastWriteTimeUtc).FirstOrDefault
+            If found IsNot Nothing AndAlso found.Length > 0 Then
+                Threading.Thread.Sleep(300)
+                Return If(found.Extension = ".pdf", PdfText(found.FullName), File.ReadAllText(found.FullName))
+            End If
+            Threading.Thread.Sleep(200)
+        Next
+        Return Nothing
+    End Function
+
+    Private Function PdfText(ByVal pdf As String) As String
+        Using p = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Return p.StandardOutput.ReadToEnd()
+        End Using
+    End Function
+
+    Private Shared Function Since() As DateTime
+        Dim t = DateTime.UtcNow.AddSeconds(-1)
+        Threading.Thread.Sleep(1100)
+        Return t
+    End Function
+
+    <Fact>
+    Public Sub ReportSavedAsPdf_HoldsTheSelectedRows()
+        Dim pdf As String = Path.ChangeExtension(dbPath, ".pdf")
+        Dim rpt = Report("Corder.rpt", "ODBC", "{Transactions.NumericInvoiceNumber} = 1005")
+        rpt.IsSaveAsOnly = True
+        rpt.ReportSaveAsPath = pdf
+        _LocalReport.Execute_ODBC_ToPDF(rpt)
+        Dim text As String = PdfText(pdf)
+        Assert.Contains("Corder", text)
+        Assert.Contains("Box 12x12x12", text)
+        Assert.Contains("Packing tape", text)
+        Assert.DoesNotContain("Box 6x6x6", text)
+    End Sub
+
+    <Fact>
+    Public Sub ReportPrinted_OnTheNamedPrinter()
+        Dim t = Since()
+        _LocalReport.Execute_ODBC(Report("PostOffice.rpt", "ODBC", "{Payments.AcctName} = ""Sample Customer"""))
+        Dim text As String = NewFile(PrintDir, t)
+        Assert.Contains("PostOffice", text)
+        Assert.Contains("Sample Customer", text)
+    End Sub
+
+    <Fact>
+    Public Sub ReportPreviewed_PrintsFromTheViewer()
+        Dim rpt = Report("PaidOut.rpt", "ODBC", "{Payments.NumericInvoiceNumber} = 1005")
+        rpt.IsPreviewReport = True
+        Dim shown As String = Nothing
+        UI.OnForm("ReportViewer", Sub(f) shown = f.Text, "cmdPrint")
+        UI.OnForm("ReportViewer", "Close")
+        Dim t = Since()
+        _LocalReport.Execute_ODBC(rpt)
+        Assert.Equal("PaidOut.rpt", shown)
+        Assert.Contains("9.47", NewFile(PrintDir, t))
+    End Sub
+
+    <Fact>
+    Public Sub ReportFromDataSet_PrintsTheQuerysRows()
+        Dim t = Since()
+        _LocalReport.Execute_DataSet(Report("Product.rpt", "Select [SKU], [Desc] From Transactions Where NumericInvoiceNumber = 1006", ""))
+        Dim text As String = NewFile(PrintDir, t)
+        Assert.Contains("BOX-06", text)
+        Assert.DoesNotContain("TAPE-2", text)
+    End Sub
+
+    <Fact>
+    Public Sub InitSAPobjects_LoadsTheEngine()
+        _LocalReport.InitSAPobjects()
+    End Sub
+
+    <Fact>
+    Public Sub HTMLReceiptFromDb_MailsTheInvoice()
+        Dim t = Since()
+        Dim emailTo As New Collection
+        emailTo.Add("customer@mail.example")
+        Assert.True(Receipt_HTML.Email_POS_HTMLReceipt_FromDb(1005, emailTo))
+        Dim mail As String = NewFile(MailDir, t)
+        Assert.Contains("To: customer@mail.example", mail)
+        Assert.Contains("Box 12x12x12", mail)
+        Assert.Contains("Packing tape", mail)
+        Assert.Contains("9.47", mail)
+        Assert.Contains("All sales are final.", mail)
+        Assert.Contains("Save 10% on your next visit.", mail)
+    End Sub
+
+    <Fact>
+    Public Sub HTMLReceiptFromObject_MailsItsLines()
+        Dim receipt As New _POS_Receipt
+        receipt.Items.Add(New _POS_ReceiptItem With {.SKU = "LBL-4", .Desc = "Labels", .UnitPrice = 1.25, .Qty = 4, .ExtPrice = 5, .Tax = 0.4})
+        receipt.Disclaimer = "All sales are final."
+        receipt.OnOffOptions = "00"
+        Dim t = Since()
+        Assert.True(Receipt_HTML.Email_POS_HTMLReceipt_FromObject(receipt, New Collection From {"customer@mail.example"}))
+        Dim mail As String = NewFile(MailDir, t)
+        Assert.Contains("Labels", mail)
+        Assert.Contains("5.40", mail)
+        Assert.DoesNotContain("All sales are final.", mail)
+    End Sub
+
+    <Fact>
+    Public Sub DropOffReceipt_MailsThePackages()
+        Dim receipt As New _DropOff_Receipt
+        receipt.Name = "Sample Customer"
+        receipt.DropOffDate = #1/5/2026 10:15:00 AM#
+        receipt.Items.Add(New _DropOff_ReceiptItem With {.Carrer = "UPS", .TrackingNumb = "1Z383827468346599", .Notes = "damaged", .PackagingFee = 4})
+        receipt.Items.Add(New _DropOff_ReceiptItem With {.Carrer = "FedEx", .TrackingNumb = "794614433551", .PackagingFee = 2.5})
+        receipt.Disclaimer = "Packages are held for 30 days."
+        Dim t = Since()
+        Assert.True(DropOff_Receipt_HTML.Email_DropOff_HTMLReceipt_FromObject(receipt, New Collection From {"customer@mail.example"}))
+        Dim mail As String = NewFile(MailDir, t)
+        Assert.Contains("1Z383827468346599", mail)
+        Assert.Contains("794614433551", mail)
+        Assert.Contains("6.50", mail)
+        Assert.Contains("Packages are held for 30 days.", mail)
+    End Sub
+
+    <Fact>
+    Public Sub HTMLReceiptFromDb_WithoutLines_MailsNothing()
+        Assert.False(Receipt_HTML.Email_POS_HTMLReceipt_FromDb(999, New Collection From {"customer@mail.example"}))
+    End Sub
+
+End Class
