@@ -28,10 +28,16 @@ Namespace CrystalDecisions.CrystalReports.Engine
             For Each t As DataTable In rpt.Data.Tables
                 p.y += LineHeight
                 p.Add(Margin, t.TableName, 10, True)
-                Dim width As Single = (PageWidth - 2 * Margin) / Math.Max(1, t.Columns.Count)
-                p.Row(t.Columns.Cast(Of DataColumn).Select(Function(c) CObj(c.ColumnName)).ToArray, width, True)
+                Dim cells As New List(Of String()) From {t.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName).ToArray}
                 For Each r As DataRowView In rpt.SelectedRows(t)
-                    p.Row(r.Row.ItemArray, width, False)
+                    cells.Add(r.Row.ItemArray.Select(Function(v) If(IsDBNull(v) OrElse v Is Nothing, "", v.ToString)).ToArray)
+                Next
+                ' Each column as wide as its longest text and a space, at 0.7 em a character; the type is made
+                ' smaller than 8 points where the columns would not fit the page.
+                Dim chars As Integer() = Enumerable.Range(0, t.Columns.Count).Select(Function(i) 1 + cells.Max(Function(c) c(i).Length)).ToArray
+                Dim size As Single = Math.Min(8, (PageWidth - 2 * Margin) / (0.7F * Math.Max(1, chars.Sum)))
+                For n As Integer = 0 To cells.Count - 1
+                    p.Row(cells(n), chars.Select(Function(c) c * 0.7F * size).ToArray, size, n = 0)
                 Next
             Next
             Return p
@@ -52,16 +58,15 @@ Namespace CrystalDecisions.CrystalReports.Engine
             pages(pages.Count - 1).Add(New Text With {.X = x, .Y = y, .Size = size, .Value = value, .Bold = bold})
         End Sub
 
-        ''' <summary>One line of cells, each cut to its column's width.</summary>
-        Private Sub Row(ByVal values As Object(), ByVal width As Single, ByVal bold As Boolean)
-            Dim fit As Integer = Math.Max(1, CInt(width / 4.6))
-            If y + LineHeight > PageHeight - Margin Then NewPage()
+        ''' <summary>One line of cells, each in its column.</summary>
+        Private Sub Row(ByVal values As String(), ByVal widths As Single(), ByVal size As Single, ByVal bold As Boolean)
+            Dim x As Single = Margin
+            If y + size > PageHeight - Margin Then NewPage()
             For i As Integer = 0 To values.Length - 1
-                Dim s As String = If(IsDBNull(values(i)) OrElse values(i) Is Nothing, "", values(i).ToString)
-                If s.Length > fit Then s = s.Substring(0, fit)
-                Place(Margin + i * width, s, 8, bold)
+                Place(x, values(i), size, bold)
+                x += widths(i)
             Next
-            y += LineHeight
+            y += size * 1.5F
         End Sub
 
         Public Function ToPrintDocument(ByVal startPageN As Integer, ByVal endPageN As Integer) As PrintDocument
@@ -72,7 +77,7 @@ Namespace CrystalDecisions.CrystalReports.Engine
             AddHandler doc.PrintPage, Sub(sender As Object, e As PrintPageEventArgs)
                                           e.Graphics.PageUnit = GraphicsUnit.Point
                                           For Each t As Text In pages(n - 1)
-                                              Using f As New Font("Arial", t.Size, If(t.Bold, FontStyle.Bold, FontStyle.Regular))
+                                              Using f As New Font("Arial", t.Size, If(t.Bold, FontStyle.Bold, FontStyle.Regular), GraphicsUnit.World)
                                                   e.Graphics.DrawString(t.Value, f, Brushes.Black, t.X, t.Y)
                                               End Using
                                           Next

@@ -7,6 +7,7 @@ Imports GarvoVia
 ''' Crystal stand-in (PDF, the CUPS queue "PDF", the viewer), the receipts through the local mail receiver.
 ''' </summary>
 Public Class GarvoViaTests
+    Implements IDisposable
 
     Private Shared ReadOnly MailDir As String = Path.Combine(If(Environment.GetEnvironmentVariable("BACKEND_MAILDIR"), "/tmp/backend-mail"), "new")
     Private Shared ReadOnly PrintDir As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
@@ -15,12 +16,17 @@ Public Class GarvoViaTests
     ''' <summary>The store: its mail settings and texts, invoice 1005 (two lines, one payment) and invoice 1006.</summary>
     Public Sub New()
         RaldeViaDb.path2db = dbPath
-        RaldeViaDb.execute_cmd("Insert Into [Setup] ([ID], [Email], [InvoiceStatement], [CouponText]) Values (1, 'store@mail.example', 'All sales are final.', 'Save 10% on your next visit.')")
-        RaldeViaDb.execute_cmd("Insert Into [Setup2] ([ID], [SMTPServerName], [SMTPServerPort], [SMTPServerEncrypted], [ReceiptOnOffOptions]) Values (1, '127.0.0.1', 2525, 0, '11')")
+        RaldeViaDb.execute_cmd("Update [Setup] Set [Email] = 'store@mail.example', [InvoiceStatement] = 'All sales are final.', [CouponText] = 'Save 10% on your next visit.' Where [ID] = 1")
+        RaldeViaDb.execute_cmd("Update [Setup2] Set [SMTPServerName] = '127.0.0.1', [SMTPServerPort] = 2525, [ReceiptOnOffOptions] = '11' Where [ID] = 1")
         RaldeViaDb.execute_cmd("Insert Into Transactions (NumericInvoiceNumber, [SKU], [Desc], UnitPrice, [Qty], ExtPrice, STax) Values (1005, 'BOX-12', 'Box 12x12x12', 2.5, 2, 5, 0.41)")
         RaldeViaDb.execute_cmd("Insert Into Transactions (NumericInvoiceNumber, [SKU], [Desc], UnitPrice, [Qty], ExtPrice, STax) Values (1005, 'TAPE-2', 'Packing tape', 3.75, 1, 3.75, 0.31)")
         RaldeViaDb.execute_cmd("Insert Into Transactions (NumericInvoiceNumber, [SKU], [Desc], UnitPrice, [Qty], ExtPrice, STax) Values (1006, 'BOX-06', 'Box 6x6x6', 1.5, 1, 1.5, 0.12)")
         RaldeViaDb.execute_cmd("Insert Into Payments (NumericInvoiceNumber, AcctName, SalesRep, [Date], [Time], [CardName], [Paid], [Payment]) Values (1005, 'Sample Customer', 'Ann', #1/5/2026#, #10:15:00#, 'VISA', 9.47, 'Credit Card')")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        File.Delete(dbPath)
+        File.Delete(Path.ChangeExtension(dbPath, ".pdf"))
     End Sub
 
     Private Function Report(ByVal reportName As String, ByVal dataSource As String, ByVal formula As String) As _ReportObject
@@ -28,29 +34,22 @@ Public Class GarvoViaTests
                                        .ReportName = reportName, .ReportFormula = formula}
     End Function
 
-    ''' <summary>The text of the file that shows up in folder after since (a mail, or a PDF read by pdftotext).</summary>
-    Private Function NewFile(ByVal folder As String, ByVal since As DateTime) As String
+    ''' <summary>The text of the file written in folder since then that holds mark (a mail, or a PDF read by pdftotext).</summary>
+    Private Function NewFile(ByVal folder As String, ByVal since As DateTime, ByVal mark As String) As String
         For i As Integer = 1 To 100
-            Dim found = New DirectoryInfo(folder).GetFiles().Where(Function(f) f.LastWriteTimeUtc >= since).OrderBy(Function(f) f.LastWriteTimeUtc).FirstOrDefault
-            If found IsNot Nothing AndAlso found.Length > 0 Then
-                Threading.Thread.Sleep(300)
-                Return If(found.Extension = ".pdf", PdfText(found.FullName), File.ReadAllText(found.FullName))
-            End If
+            For Each f In New DirectoryInfo(folder).GetFiles().Where(Function(x) x.LastWriteTimeUtc >= since AndAlso x.Length > 0)
+                Dim text As String = If(f.Extension = ".pdf", PdfText(f.FullName), File.ReadAllText(f.FullName))
+                If text.Contains(mark) Then Return text
+            Next
             Threading.Thread.Sleep(200)
         Next
-        Return Nothing
+        Return ""
     End Function
 
     Private Function PdfText(ByVal pdf As String) As String
-        Using p = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Using p = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
             Return p.StandardOutput.ReadToEnd()
         End Using
-    End Function
-
-    Private Shared Function Since() As DateTime
-        Dim t = DateTime.UtcNow.AddSeconds(-1)
-        Threading.Thread.Sleep(1100)
-        Return t
     End Function
 
     <Fact>
@@ -69,10 +68,9 @@ Public Class GarvoViaTests
 
     <Fact>
     Public Sub ReportPrinted_OnTheNamedPrinter()
-        Dim t = Since()
+        Dim t = DateTime.UtcNow
         _LocalReport.Execute_ODBC(Report("PostOffice.rpt", "ODBC", "{Payments.AcctName} = ""Sample Customer"""))
-        Dim text As String = NewFile(PrintDir, t)
-        Assert.Contains("PostOffice", text)
+        Dim text As String = NewFile(PrintDir, t, "PostOffice")
         Assert.Contains("Sample Customer", text)
     End Sub
 
@@ -83,17 +81,17 @@ Public Class GarvoViaTests
         Dim shown As String = Nothing
         UI.OnForm("ReportViewer", Sub(f) shown = f.Text, "cmdPrint")
         UI.OnForm("ReportViewer", "Close")
-        Dim t = Since()
+        Dim t = DateTime.UtcNow
         _LocalReport.Execute_ODBC(rpt)
         Assert.Equal("PaidOut.rpt", shown)
-        Assert.Contains("9.47", NewFile(PrintDir, t))
+        Assert.Contains("9.47", NewFile(PrintDir, t, "PaidOut"))
     End Sub
 
     <Fact>
     Public Sub ReportFromDataSet_PrintsTheQuerysRows()
-        Dim t = Since()
+        Dim t = DateTime.UtcNow
         _LocalReport.Execute_DataSet(Report("Product.rpt", "Select [SKU], [Desc] From Transactions Where NumericInvoiceNumber = 1006", ""))
-        Dim text As String = NewFile(PrintDir, t)
+        Dim text As String = NewFile(PrintDir, t, "Product")
         Assert.Contains("BOX-06", text)
         Assert.DoesNotContain("TAPE-2", text)
     End Sub
@@ -105,11 +103,11 @@ Public Class GarvoViaTests
 
     <Fact>
     Public Sub HTMLReceiptFromDb_MailsTheInvoice()
-        Dim t = Since()
+        Dim t = DateTime.UtcNow
         Dim emailTo As New Collection
         emailTo.Add("customer@mail.example")
         Assert.True(Receipt_HTML.Email_POS_HTMLReceipt_FromDb(1005, emailTo))
-        Dim mail As String = NewFile(MailDir, t)
+        Dim mail As String = NewFile(MailDir, t, "Subject: Receipt for Invoice # 1005")
         Assert.Contains("To: customer@mail.example", mail)
         Assert.Contains("Box 12x12x12", mail)
         Assert.Contains("Packing tape", mail)
@@ -124,9 +122,9 @@ Public Class GarvoViaTests
         receipt.Items.Add(New _POS_ReceiptItem With {.SKU = "LBL-4", .Desc = "Labels", .UnitPrice = 1.25, .Qty = 4, .ExtPrice = 5, .Tax = 0.4})
         receipt.Disclaimer = "All sales are final."
         receipt.OnOffOptions = "00"
-        Dim t = Since()
+        Dim t = DateTime.UtcNow
         Assert.True(Receipt_HTML.Email_POS_HTMLReceipt_FromObject(receipt, New Collection From {"customer@mail.example"}))
-        Dim mail As String = NewFile(MailDir, t)
+        Dim mail As String = NewFile(MailDir, t, "Subject: Receipt for Invoice # 0")
         Assert.Contains("Labels", mail)
         Assert.Contains("5.40", mail)
         Assert.DoesNotContain("All sales are final.", mail)
@@ -140,9 +138,9 @@ Public Class GarvoViaTests
         receipt.Items.Add(New _DropOff_ReceiptItem With {.Carrer = "UPS", .TrackingNumb = "1Z383827468346599", .Notes = "damaged", .PackagingFee = 4})
         receipt.Items.Add(New _DropOff_ReceiptItem With {.Carrer = "FedEx", .TrackingNumb = "794614433551", .PackagingFee = 2.5})
         receipt.Disclaimer = "Packages are held for 30 days."
-        Dim t = Since()
+        Dim t = DateTime.UtcNow
         Assert.True(DropOff_Receipt_HTML.Email_DropOff_HTMLReceipt_FromObject(receipt, New Collection From {"customer@mail.example"}))
-        Dim mail As String = NewFile(MailDir, t)
+        Dim mail As String = NewFile(MailDir, t, "Subject: Drop Off Receipt")
         Assert.Contains("1Z383827468346599", mail)
         Assert.Contains("794614433551", mail)
         Assert.Contains("6.50", mail)
