@@ -112,8 +112,10 @@ INSERT INTO Notifications ([FileName], [EmailSubject]) VALUES ('You have a packa
 
 -- Drop-off packages (RaldeVia_DropOffPackagesDb)
 CREATE TABLE DropOff_Packages ([TrackingNo] TEXT COLLATE NOCASE, [ManifestDate] DATETIME,
-  [CarrierName] TEXT COLLATE NOCASE, [IsGround] BIT DEFAULT 0, [CustomerName] TEXT COLLATE NOCASE);
-CREATE TABLE DropOff_Compensation ([CarrierName] TEXT COLLATE NOCASE, [Amount] DOUBLE DEFAULT 0);
+  [CarrierName] TEXT COLLATE NOCASE, [IsGround] BIT DEFAULT 0, [CustomerName] TEXT COLLATE NOCASE,
+  [ContactID] INTEGER DEFAULT 0, [DropOffDate] DATETIME, [Notes] TEXT COLLATE NOCASE,
+  [PackagingFee] DOUBLE DEFAULT 0, [ClerkID] TEXT COLLATE NOCASE);
+CREATE TABLE DropOff_Compensation ([CarrierName] TEXT COLLATE NOCASE, [PackagingFee] DOUBLE DEFAULT 0);
 
 -- Rentals (TicketRiteDb)
 CREATE TABLE Gender ([GenderID] INTEGER PRIMARY KEY AUTOINCREMENT, [GenderName] TEXT COLLATE NOCASE);
