@@ -257,9 +257,10 @@ Public Partial Class Gateway
         Dim flag As Boolean = False
 
         Try
-            If FedExWeb.FedEx_Data2XML.Convert_VB6Setup2DotNetObject(vb6_setup) Then
-                If FedExWeb._FedExWeb.Submit_AddressValidation(vb6_contact) Then
-                    flag = True
+            Dim BaseContact As New CommonShip._baseContact
+            If copy_baseContactClass(vb6_contact, BaseContact) AndAlso FedExWeb.FedEx_Data2XML.Convert_VB6Setup2DotNetObject(vb6_setup) Then
+                If FedExWeb._FedExWeb.Submit_AddressValidation(BaseContact) Then
+                    flag = copy_baseContactClass(BaseContact, vb6_contact)
                 End If
             End If
 
@@ -1288,7 +1289,7 @@ Public Partial Class Gateway
         Try
             ' err is used as the heading of the error report, so it holds only what the caller
             ' passed in or what the callee wrote before throwing.
-            Return Gateway_iDimension_GetDimensionalUnits(length, width, height, err)
+            Return iDimension.iDimension.GetDimensionalUnits(length, width, height, err)
 
         Catch ex As Exception
             CommonCode._MsgBox.ErrorMessageReport(ex, err, "Gateway")

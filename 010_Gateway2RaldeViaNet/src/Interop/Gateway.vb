@@ -361,47 +361,46 @@ Namespace Interop
         End Function
 
         ''' <summary>
-        ''' This returns a String rather than a Boolean, and err is passed by value.
+        ''' This returns a String rather than a Boolean; err is ByRef and is returned to VB6.
         ''' </summary>
         <DebuggerStepThrough()> _
-        Public Overridable Function Gateway_iDimension_CheckStatus(ByVal err As String) As String
+        Public Overridable Function Gateway_iDimension_CheckStatus(ByRef err As String) As String
             Return CType(Me.FormInstance, Gateway2RaldeViaNet.Gateway).Gateway_iDimension_CheckStatus(err)
         End Function
 
         ''' <summary>
-        ''' length, width and height are the ByRef values returned to VB6, and err is passed by
-        ''' value.
+        ''' length, width, height and err are the ByRef values returned to VB6.
         ''' </summary>
         <DebuggerStepThrough()> _
-        Public Overridable Function Gateway_iDimension_GetDimensions(ByRef length As String, ByRef width As String, ByRef height As String, ByVal err As String) As Boolean
+        Public Overridable Function Gateway_iDimension_GetDimensions(ByRef length As String, ByRef width As String, ByRef height As String, ByRef err As String) As Boolean
             Return CType(Me.FormInstance, Gateway2RaldeViaNet.Gateway).Gateway_iDimension_GetDimensions(length, width, height, err)
         End Function
 
         <DebuggerStepThrough()> _
-        Public Overridable Function Gateway_iDimension_GetDimensionalUnits(ByRef length As String, ByRef width As String, ByRef height As String, ByVal err As String) As Boolean
+        Public Overridable Function Gateway_iDimension_GetDimensionalUnits(ByRef length As String, ByRef width As String, ByRef height As String, ByRef err As String) As Boolean
             Return CType(Me.FormInstance, Gateway2RaldeViaNet.Gateway).Gateway_iDimension_GetDimensionalUnits(length, width, height, err)
         End Function
 
         ''' <summary>
-        ''' weight is the only ByRef value here. The other weight wrappers below share this shape.
+        ''' weight and err are the ByRef values here. The other weight wrappers below share this shape.
         ''' </summary>
         <DebuggerStepThrough()> _
-        Public Overridable Function Gateway_iDimension_GetWeightInOz(ByRef weight As String, ByVal err As String) As Boolean
+        Public Overridable Function Gateway_iDimension_GetWeightInOz(ByRef weight As String, ByRef err As String) As Boolean
             Return CType(Me.FormInstance, Gateway2RaldeViaNet.Gateway).Gateway_iDimension_GetWeightInOz(weight, err)
         End Function
 
         <DebuggerStepThrough()> _
-        Public Overridable Function Gateway_iDimension_GetWeight_Raw(ByRef weight As String, ByVal err As String) As Boolean
+        Public Overridable Function Gateway_iDimension_GetWeight_Raw(ByRef weight As String, ByRef err As String) As Boolean
             Return CType(Me.FormInstance, Gateway2RaldeViaNet.Gateway).Gateway_iDimension_GetWeight_Raw(weight, err)
         End Function
 
         <DebuggerStepThrough()> _
-        Public Overridable Function Gateway_iDimension_GetScaleDisplayWeight(ByRef weight As String, ByVal err As String) As Boolean
+        Public Overridable Function Gateway_iDimension_GetScaleDisplayWeight(ByRef weight As String, ByRef err As String) As Boolean
             Return CType(Me.FormInstance, Gateway2RaldeViaNet.Gateway).Gateway_iDimension_GetScaleDisplayWeight(weight, err)
         End Function
 
         <DebuggerStepThrough()> _
-        Public Overridable Function Gateway_iDimension_GetScaleWeightUnit(ByRef weight As String, ByVal err As String) As Boolean
+        Public Overridable Function Gateway_iDimension_GetScaleWeightUnit(ByRef weight As String, ByRef err As String) As Boolean
             Return CType(Me.FormInstance, Gateway2RaldeViaNet.Gateway).Gateway_iDimension_GetScaleWeightUnit(weight, err)
         End Function
 
