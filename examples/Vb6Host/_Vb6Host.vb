@@ -70,6 +70,10 @@ Module _Vb6Host
             Case "Stamp" : obj = New EndiciaWeb._EndiciaStamps
             Case "Labels" : obj = New EndiciaWeb._EndiciaWeb._Labels
             Case "gShip" : obj = New PackMasterII.gShip_Class
+            Case "FormProps" : obj = New FormProps
+            Case "Report" : obj = New GarvoVia._ReportObject
+            Case "Receipt" : obj = New GarvoVia._POS_Receipt
+            Case "Collection" : obj = New Collection
             Case Else : Return text
         End Select
         For Each pair As String In text.Substring(text.IndexOf(":"c) + 1).Split(";"c)

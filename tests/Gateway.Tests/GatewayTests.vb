@@ -187,4 +187,67 @@ Public Class GatewayTests
         Assert.True(Directory.GetFiles(thermal).Length >= jobs + 2 AndAlso Directory.GetFiles(pdfs).Length >= receipts + 2)
     End Sub
 
+    <Fact>
+    Public Sub Endicia_AccountFormsLabelsStampsPickupsStatusRefundScanFormAndAddress()
+        Dim account As String = "G" & Guid.NewGuid.ToString("N").Substring(0, 9)
+        Dim labels As String = Directory.CreateDirectory(Path.Combine(Folder, account)).FullName
+        Dim setup As Object = New EndiciaWeb._EndiciaSetup With {.RequesterID = "lxxx", .AccountID = account, .PassPhrase = "first phrase", .PartnerCustomerID = "C100",
+            .PartnerTransactionID = "T100", .Test = "No", .LabelFilePath = labels, .LabelImageType = "GIF Image", .LabelType = "Default", .LabelSubtype = "None",
+            .LabelSize = "4X6", .DbPath = Path.Combine(labels, "RaldeVia.mdb")}
+        UI.OnForm("ChangePassPhrase", Sub(f) UI.Find(Of TextBox)(f, "txtChangeTo").Text = "second phrase", "cmdApply")
+        UI.OnForm("MsgBoxOK", "OK_Button")
+        gateway.Gateway_EndiciaWeb_ChangePassPhrase(setup)
+        Assert.Equal("second phrase", setup.PassPhrase)
+        Using client As New Net.WebClient
+            client.UploadString("http://127.0.0.1:8102/billing", "account=" & account & "&paid=yes")
+        End Using
+        UI.OnForm("BuyingPostage", Sub(f) UI.Find(Of TextBox)(f, "txtAmountToAdd").Text = "25", "cmdApply")
+        UI.OnForm("MsgBoxOK", "OK_Button")
+        UI.OnForm("BuyingPostage", "cmdExit")
+        gateway.Gateway_EndiciaWeb_BuyPostage(setup)
+        Dim balance As String = Nothing
+        UI.OnForm("AccountStatus", Sub(f) balance = UI.Find(Of Label)(f, "lblPostageBalance").Text, "cmdExit")
+        gateway.Gateway_EndiciaWeb_AccountStatus(setup)
+        Assert.Equal(25D.ToString("C"), balance)
+        UI.OnForm("PackagePickUp", Sub(f) UI.Find(Of ComboBox)(f, "cmbPickupLocation").Text = "Mail Room", "cmdApply")
+        UI.OnForm("MsgBoxOK", "OK_Button")
+        gateway.Gateway_EndiciaWeb_PickUpLocation(setup)
+        Assert.Equal(0, UI.Pending)
+
+        Dim shipment = Host.Shipment("USPS", "USPS-PRI", 2, 3)
+        Dim shipped As Object = Host.Response(shipment)
+        Assert.True(gateway.Gateway_EndiciaWeb_ShipAPackage(setup, shipment, shipped))
+        Assert.StartsWith("9405", shipped.Packages(2).TrackingNo)
+        Dim printed As New EndiciaWeb._EndiciaWeb._Labels With {.PrinterName = "PDF"}
+        printed.LabelPath.Add(labels & "\PACK1_label1.GIF")
+        gateway.Gateway_EndiciaWeb_Print(printed, True)
+        Dim stamps As Object = New baseWebResponse_Shipment
+        stamps.Packages.Add(New baseWebResponse_Package With {.PackageID = "STAMP1"})
+        Dim stamp As New EndiciaWeb._EndiciaStamps With {.MailClass = "FirstClass", .MailpieceShape = "Letter", .Quantity = 2, .WeightOz = 1, .ShipDate = Date.Today, .ToCountryCode = "US", .TestPrint = True}
+        Assert.True(gateway.Gateway_EndiciaWeb_DYMOStamp(setup, stamp, stamps))
+        Assert.True(stamps.TotalCharges > 0)
+
+        Dim pickup As Object = New baseWebResponse_Shipment
+        pickup.Packages.Add(New baseWebResponse_Package With {.ServiceCode = "USPS-PRI", .PackageWeight = 5})
+        Assert.True(gateway.Gateway_EndiciaWeb_SchedulePickup(setup, pickup))
+        Assert.Matches("^WTC\d{8}$", pickup.ShipmentID)
+        Assert.True(gateway.Gateway_EndiciaWeb_CancelPickup(setup, pickup))
+        UI.OnForm("PackageStatus", "cmdExit")
+        Assert.True(gateway.Gateway_EndiciaWeb_PackageStatus(setup, shipped))
+        Dim refund As Object = New baseWebResponse_Shipment
+        refund.Packages.Add(shipped.Packages(1))
+        Assert.True(gateway.Gateway_EndiciaWeb_PackageRefund(setup, refund))
+        Assert.Equal("True", refund.Packages(1).LabelImage)
+        Dim scan As Object = New baseWebResponse_Shipment
+        scan.Packages.Add(shipped.Packages(2))
+        Assert.True(gateway.Gateway_EndiciaWeb_SCANform(setup, scan))
+        Assert.Matches("^\d{10}$", scan.ShipmentID)
+
+        Dim contact As Object = Host.Contact("200 Oak Avenue", "Alameda", "CA", "94501")
+        UI.OnForm("DialAZipForm", "cmdApply")
+        Assert.True(gateway.Gateway_EndiciaWeb_DialAZip(labels, contact))
+        Assert.Equal(0, UI.Pending)
+        Assert.Matches("^94501-\d{4}$", contact.Zip)
+    End Sub
+
 End Class

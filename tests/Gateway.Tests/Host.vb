@@ -63,4 +63,29 @@ Public Module Host
                                            .LabelFilePath = Directory.CreateDirectory(Path.Combine(Folder, "fedex")).FullName}
     End Function
 
+    ''' <summary>A new store database in a new folder (its path), its mail account the local receiver (127.0.0.1:2525).</summary>
+    Public Function Store() As String
+        DbCode.RaldeViaDb.path2db = Path.Combine(Directory.CreateDirectory(Path.Combine(Folder, Guid.NewGuid.ToString("N"))).FullName, "RaldeVia.mdb")
+        Assert.True(DbCode.RaldeViaDb.execute_cmd("UPDATE [Setup] SET [Name] = 'Ship Shop', [FName] = 'Sam', [LName] = 'Store', [Email] = 'store@mail.example'"))
+        Assert.True(DbCode.RaldeViaDb.execute_cmd("UPDATE [Setup2] SET [SMTPUserID] = 'store@mail.example', [SMTPServerName] = '127.0.0.1', [SMTPServerPort] = 2525"))
+        Return DbCode.RaldeViaDb.path2db
+    End Function
+
+    ''' <summary>A new address, its mail told from others' by it.</summary>
+    Public Function Address(ByVal name As String) As String
+        Return name & "-" & Guid.NewGuid.ToString("N").Substring(0, 12) & "@mail.example"
+    End Function
+
+    ''' <summary>The subjects of the mails (as the local receiver wrote them) to address, once count came (or 5 s passed).</summary>
+    Public Function Subjects(ByVal address As String, ByVal count As Integer) As String()
+        Dim dir As String = Path.Combine(If(Environment.GetEnvironmentVariable("BACKEND_MAILDIR"), "/tmp/backend-mail"), "new")
+        Dim found As String() = {}
+        For tries As Integer = 1 To 50
+            found = Directory.GetFiles(dir).Select(Function(f) File.ReadAllText(f)).Where(Function(m) m.Contains(address)).ToArray()
+            If found.Length >= count Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Return found.Select(Function(m) Text.RegularExpressions.Regex.Match(m, "^Subject: (.*)$", Text.RegularExpressions.RegexOptions.Multiline).Groups(1).Value.Trim).OrderBy(Function(t) t).ToArray()
+    End Function
+
 End Module
