@@ -148,16 +148,15 @@ Public Class JobTests
         labels.PrinterName = "PDF"
         labels.LabelPath.AddRange({"PACK1_label1.GIF", "PACK1_label2.GIF", "PACK1_label1.GIF"}.Select(Function(f) setup.LabelFilePath & "\" & f))
         Dim pdfDir As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        Dim before As Integer = Directory.GetFiles(pdfDir).Length
+        Dim before As String() = Directory.GetFiles(pdfDir)
         _EndiciaWeb.Print_LabelsFromImage2On1Page(labels, True)
         Dim printed As String = Nothing
         For wait As Integer = 1 To 100
-            printed = Directory.GetFiles(pdfDir).OrderBy(Function(f) File.GetLastWriteTime(f)).LastOrDefault
-            If Directory.GetFiles(pdfDir).Length > before Then Exit For
+            printed = Directory.GetFiles(pdfDir).Except(before).FirstOrDefault
+            If printed IsNot Nothing AndAlso File.ReadAllText(printed).TrimEnd.EndsWith("%%EOF") Then Exit For
             Threading.Thread.Sleep(200)
         Next
-        Assert.True(Directory.GetFiles(pdfDir).Length > before, "no PDF came out of the PDF queue")
-        Threading.Thread.Sleep(500)
+        Assert.True(printed IsNot Nothing, "no PDF came out of the PDF queue")
         Assert.Equal(2, Text.RegularExpressions.Regex.Matches(File.ReadAllText(printed), "/Type\s*/Page[^s]").Count)
     End Sub
 
