@@ -8,7 +8,8 @@ Public Class ReceiptPrintingTests
 
     Private Const RECEIPT_PRINTER As String = "CITIZEN CT-S2000"
 
-    ''' <summary>The text of the first PDF printed after since that holds marker (waits for CUPS).</summary>
+    ''' <summary>The text of the first PDF printed after since that holds marker (waits for CUPS). Markers are upper case:
+    ''' the font sets "ff" as one ligature, which pdftotext does not read back.</summary>
     Private Function PrintedPdf(ByVal since As Date, ByVal marker As String) As String
         Dim dir As String = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
         For i As Integer = 1 To 60
@@ -67,7 +68,7 @@ Public Class ReceiptPrintingTests
 
     <Fact>
     Public Sub PrintText_PrintsTheTextBox_OnTheReceiptPrinter()
-        Dim marker As String = "Text " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim marker As String = "Text " & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper
         Dim since As Date = Date.Now
         ClickOnTest("Button1", "Sales Receipt" & vbCrLf & marker)
         Dim printed As String = PrintedPdf(since, marker)
@@ -76,7 +77,7 @@ Public Class ReceiptPrintingTests
 
     <Fact>
     Public Sub PrintFile_PrintsTheClosingDrawerFile()
-        Dim marker As String = "Drawer " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim marker As String = "Drawer " & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper
         WriteClosingDrawer("Closing Drawer" & vbCrLf & marker)
         Dim since As Date = Date.Now
         ClickOnTest("Button2")
@@ -97,7 +98,7 @@ Public Class ReceiptPrintingTests
 
     <Fact>
     Public Sub PreviewFile_ShowsTheFile_AndItsPrintButtonPrintsIt()
-        Dim marker As String = "Preview " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim marker As String = "Preview " & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper
         WriteClosingDrawer("Closing Drawer" & vbCrLf & marker)
         Dim shown As String = Nothing
         UI.OnForm("Preview", Sub(f) shown = UI.Find(Of TextBox)(f, "txtPreview").Text, "cmdPrint")
