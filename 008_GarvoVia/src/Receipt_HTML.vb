@@ -64,27 +64,27 @@ Public Module Receipt_HTML
         Dim html As New StringBuilder
         Dim subTotal As Double = 0
         Dim tax As Double = 0
-        html.Append("<html><body style=""font-family:Arial""><h2>Receipt</h2><p>Invoice # " & receipt.InvoiceNo)
+        html.AppendLine("<html><body style=""font-family:Arial""><h2>Receipt</h2><p>Invoice # " & receipt.InvoiceNo)
         If receipt.Payments.Count > 0 Then
             Dim first As _POS_ReceiptPayment = receipt.Payments(1)
-            html.Append("<br>" & first.PaidOn.ToString("g") & "<br>Customer: " & to_Html(first.AcctName) & "<br>Sales Rep: " & to_Html(first.SalesRep))
+            html.AppendLine("<br>" & first.PaidOn.ToString("g") & "<br>Customer: " & to_Html(first.AcctName) & "<br>Sales Rep: " & to_Html(first.SalesRep))
         End If
-        html.Append("</p><table><tr><th align=""left"">SKU</th><th align=""left"">Description</th><th>Qty</th><th>Price</th><th>Amount</th></tr>")
+        html.AppendLine("</p><table><tr><th align=""left"">SKU</th><th align=""left"">Description</th><th>Qty</th><th>Price</th><th>Amount</th></tr>")
         For Each item As _POS_ReceiptItem In receipt.Items
-            html.Append("<tr><td>" & to_Html(item.SKU) & "</td><td>" & to_Html(item.Desc) & "</td><td align=""right"">" & item.Qty & "</td><td align=""right"">" & Format(item.UnitPrice, "0.00") & "</td><td align=""right"">" & Format(item.ExtPrice, "0.00") & "</td></tr>")
+            html.AppendLine("<tr><td>" & to_Html(item.SKU) & "</td><td>" & to_Html(item.Desc) & "</td><td align=""right"">" & item.Qty & "</td><td align=""right"">" & Format(item.UnitPrice, "0.00") & "</td><td align=""right"">" & Format(item.ExtPrice, "0.00") & "</td></tr>")
             subTotal += item.ExtPrice
             tax += item.Tax
         Next
-        html.Append("<tr><td colspan=""4"">Subtotal</td><td align=""right"">" & Format(subTotal, "0.00") & "</td></tr>")
-        html.Append("<tr><td colspan=""4"">Tax</td><td align=""right"">" & Format(tax, "0.00") & "</td></tr>")
-        html.Append("<tr><td colspan=""4""><b>Total</b></td><td align=""right""><b>" & Format(subTotal + tax, "0.00") & "</b></td></tr>")
+        html.AppendLine("<tr><td colspan=""4"">Subtotal</td><td align=""right"">" & Format(subTotal, "0.00") & "</td></tr>")
+        html.AppendLine("<tr><td colspan=""4"">Tax</td><td align=""right"">" & Format(tax, "0.00") & "</td></tr>")
+        html.AppendLine("<tr><td colspan=""4""><b>Total</b></td><td align=""right""><b>" & Format(subTotal + tax, "0.00") & "</b></td></tr>")
         For Each payment As _POS_ReceiptPayment In receipt.Payments
-            html.Append("<tr><td colspan=""4"">" & to_Html(Trim(payment.Payment & " " & payment.CardName & " " & payment.CheckNum)) & "</td><td align=""right"">" & Format(payment.Paid, "0.00") & "</td></tr>")
+            html.AppendLine("<tr><td colspan=""4"">" & to_Html(Trim(payment.Payment & " " & payment.CardName & " " & payment.CheckNum)) & "</td><td align=""right"">" & Format(payment.Paid, "0.00") & "</td></tr>")
         Next
-        html.Append("</table>")
-        If Mid(receipt.OnOffOptions, 1, 1) <> "0" Then html.Append("<p>" & to_Html(receipt.Disclaimer) & "</p>")
-        If Mid(receipt.OnOffOptions, 2, 1) <> "0" Then html.Append("<p>" & to_Html(receipt.Coupons) & "</p>")
-        html.Append("</body></html>")
+        html.AppendLine("</table>")
+        If Mid(receipt.OnOffOptions, 1, 1) <> "0" Then html.AppendLine("<p>" & to_Html(receipt.Disclaimer) & "</p>")
+        If Mid(receipt.OnOffOptions, 2, 1) <> "0" Then html.AppendLine("<p>" & to_Html(receipt.Coupons) & "</p>")
+        html.AppendLine("</body></html>")
         Return send_HTMLReceipt("Receipt for Invoice # " & receipt.InvoiceNo, html.ToString, emailTo)
     End Function
 
@@ -97,7 +97,7 @@ Public Module Receipt_HTML
 
     ''' <summary>
     ''' Sends html from the store's address to each address of emailTo with the store's SMTP settings. False when the
-    ''' store database holds no SMTP settings or the mail was not sent.
+    ''' store database holds no SMTP settings; when the mail was not sent, throws its reason (_MySMTP_MailObject.ErrorMsg).
     ''' </summary>
     Friend Function send_HTMLReceipt(ByVal subject As String, ByVal html As String, ByVal emailTo As Object) As Boolean
         Dim SMTP_Set As New _MySMTP_MailObject
@@ -122,6 +122,7 @@ Public Module Receipt_HTML
             End With
         End If
         RaldeViaDb.Close_dreader(sd_reader)
+        If Not send_HTMLReceipt AndAlso String.Empty <> SMTP_Set.ErrorMsg Then Throw New ArgumentException(SMTP_Set.ErrorMsg)
     End Function
 
 End Module

@@ -13,15 +13,18 @@ Public Class GarvoViaTests
     Private Shared ReadOnly PrintDir As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
     Private ReadOnly dbPath As String = Path.Combine(Path.GetTempPath(), "garvovia-" & Guid.NewGuid.ToString("N") & ".mdb")
 
-    ''' <summary>The store: its mail settings and texts, invoice 1005 (two lines, one payment) and invoice 1006.</summary>
+    ''' <summary>The store: its mail settings and texts, invoice 1005 (five lines, one payment) and invoice 1006.</summary>
     Public Sub New()
         RaldeViaDb.path2db = dbPath
         RaldeViaDb.execute_cmd("Update [Setup] Set [Email] = 'store@mail.example', [InvoiceStatement] = 'All sales are final.', [CouponText] = 'Save 10% on your next visit.' Where [ID] = 1")
         RaldeViaDb.execute_cmd("Update [Setup2] Set [SMTPServerName] = '127.0.0.1', [SMTPServerPort] = 2525, [ReceiptOnOffOptions] = '11' Where [ID] = 1")
         RaldeViaDb.execute_cmd("Insert Into Transactions (NumericInvoiceNumber, [SKU], [Desc], UnitPrice, [Qty], ExtPrice, STax) Values (1005, 'BOX-12', 'Box 12x12x12', 2.5, 2, 5, 0.41)")
         RaldeViaDb.execute_cmd("Insert Into Transactions (NumericInvoiceNumber, [SKU], [Desc], UnitPrice, [Qty], ExtPrice, STax) Values (1005, 'TAPE-2', 'Packing tape', 3.75, 1, 3.75, 0.31)")
+        RaldeViaDb.execute_cmd("Insert Into Transactions (NumericInvoiceNumber, [SKU], [Desc], UnitPrice, [Qty], ExtPrice, STax) Values (1005, 'BUBL-1', 'Bubble wrap', 4, 1, 4, 0.33)")
+        RaldeViaDb.execute_cmd("Insert Into Transactions (NumericInvoiceNumber, [SKU], [Desc], UnitPrice, [Qty], ExtPrice, STax) Values (1005, 'LBL-4', 'Labels', 1.25, 4, 5, 0.41)")
+        RaldeViaDb.execute_cmd("Insert Into Transactions (NumericInvoiceNumber, [SKU], [Desc], UnitPrice, [Qty], ExtPrice, STax) Values (1005, 'PEAN-1', 'Packing peanuts', 6.5, 1, 6.5, 0.54)")
         RaldeViaDb.execute_cmd("Insert Into Transactions (NumericInvoiceNumber, [SKU], [Desc], UnitPrice, [Qty], ExtPrice, STax) Values (1006, 'BOX-06', 'Box 6x6x6', 1.5, 1, 1.5, 0.12)")
-        RaldeViaDb.execute_cmd("Insert Into Payments (NumericInvoiceNumber, AcctName, SalesRep, [Date], [Time], [CardName], [Paid], [Payment]) Values (1005, 'Sample Customer', 'Ann', #1/5/2026#, #10:15:00#, 'VISA', 9.47, 'Credit Card')")
+        RaldeViaDb.execute_cmd("Insert Into Payments (NumericInvoiceNumber, AcctName, SalesRep, [Date], [Time], [CardName], [Paid], [Payment]) Values (1005, 'Sample Customer', 'Ann', #1/5/2026#, #10:15:00#, 'VISA', 26.25, 'Credit Card')")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -84,7 +87,7 @@ Public Class GarvoViaTests
         Dim t = DateTime.UtcNow
         _LocalReport.Execute_ODBC(rpt)
         Assert.Equal("PaidOut.rpt", shown)
-        Assert.Contains("9.47", NewFile(PrintDir, t, "PaidOut"))
+        Assert.Contains("26.25", NewFile(PrintDir, t, "PaidOut"))
     End Sub
 
     <Fact>
@@ -109,9 +112,10 @@ Public Class GarvoViaTests
         Assert.True(Receipt_HTML.Email_POS_HTMLReceipt_FromDb(1005, emailTo))
         Dim mail As String = NewFile(MailDir, t, "Subject: Receipt for Invoice # 1005")
         Assert.Contains("To: customer@mail.example", mail)
-        Assert.Contains("Box 12x12x12", mail)
-        Assert.Contains("Packing tape", mail)
-        Assert.Contains("9.47", mail)
+        For Each sku As String In {"BOX-12", "TAPE-2", "BUBL-1", "LBL-4", "PEAN-1"}
+            Assert.Contains("<tr><td>" & sku & "</td>", mail)
+        Next
+        Assert.Contains("26.25", mail)
         Assert.Contains("All sales are final.", mail)
         Assert.Contains("Save 10% on your next visit.", mail)
     End Sub
@@ -119,13 +123,17 @@ Public Class GarvoViaTests
     <Fact>
     Public Sub HTMLReceiptFromObject_MailsItsLines()
         Dim receipt As New _POS_Receipt
-        receipt.Items.Add(New _POS_ReceiptItem With {.SKU = "LBL-4", .Desc = "Labels", .UnitPrice = 1.25, .Qty = 4, .ExtPrice = 5, .Tax = 0.4})
+        For i As Integer = 1 To 5
+            receipt.Items.Add(New _POS_ReceiptItem With {.SKU = "LBL-" & i, .Desc = "Shipping labels 4 x 6 in, roll of 250", .UnitPrice = 0.25, .Qty = 4, .ExtPrice = 1, .Tax = 0.08})
+        Next
         receipt.Disclaimer = "All sales are final."
         receipt.OnOffOptions = "00"
         Dim t = DateTime.UtcNow
         Assert.True(Receipt_HTML.Email_POS_HTMLReceipt_FromObject(receipt, New Collection From {"customer@mail.example"}))
         Dim mail As String = NewFile(MailDir, t, "Subject: Receipt for Invoice # 0")
-        Assert.Contains("Labels", mail)
+        For i As Integer = 1 To 5
+            Assert.Contains("<tr><td>LBL-" & i & "</td>", mail)
+        Next
         Assert.Contains("5.40", mail)
         Assert.DoesNotContain("All sales are final.", mail)
     End Sub
@@ -135,21 +143,28 @@ Public Class GarvoViaTests
         Dim receipt As New _DropOff_Receipt
         receipt.Name = "Sample Customer"
         receipt.DropOffDate = #1/5/2026 10:15:00 AM#
-        receipt.Items.Add(New _DropOff_ReceiptItem With {.Carrer = "UPS", .TrackingNumb = "1Z383827468346599", .Notes = "damaged", .PackagingFee = 4})
-        receipt.Items.Add(New _DropOff_ReceiptItem With {.Carrer = "FedEx", .TrackingNumb = "794614433551", .PackagingFee = 2.5})
+        Dim tracking As String() = {"1Z383827468346599", "794614433551", "1Z383827468346600", "794614433552", "9400100000000000000001"}
+        receipt.Items.Add(New _DropOff_ReceiptItem With {.Carrer = "UPS", .TrackingNumb = tracking(0), .Notes = "damaged", .PackagingFee = 4})
+        For i As Integer = 1 To 4
+            receipt.Items.Add(New _DropOff_ReceiptItem With {.Carrer = "FedEx", .TrackingNumb = tracking(i), .Notes = "box taped again at the counter; label reprinted by the clerk on duty", .PackagingFee = 2.5})
+        Next
         receipt.Disclaimer = "Packages are held for 30 days."
         Dim t = DateTime.UtcNow
         Assert.True(DropOff_Receipt_HTML.Email_DropOff_HTMLReceipt_FromObject(receipt, New Collection From {"customer@mail.example"}))
         Dim mail As String = NewFile(MailDir, t, "Subject: Drop Off Receipt")
-        Assert.Contains("1Z383827468346599", mail)
-        Assert.Contains("794614433551", mail)
-        Assert.Contains("6.50", mail)
+        For Each number As String In tracking
+            Assert.Contains(number, mail)
+        Next
+        Assert.Contains("14.00", mail)
         Assert.Contains("Packages are held for 30 days.", mail)
     End Sub
 
     <Fact>
-    Public Sub HTMLReceiptFromDb_WithoutLines_MailsNothing()
+    Public Sub HTMLReceiptFromDb_WithoutLines_MailsNothing_AndAMailNotSentSaysWhy()
         Assert.False(Receipt_HTML.Email_POS_HTMLReceipt_FromDb(999, New Collection From {"customer@mail.example"}))
+        RaldeViaDb.execute_cmd("Update [Setup2] Set [SMTPServerPort] = 1 Where [ID] = 1")
+        Dim ex = Assert.Throws(Of ArgumentException)(Function() Receipt_HTML.Email_POS_HTMLReceipt_FromDb(1005, New Collection From {"customer@mail.example"}))
+        Assert.Contains("refused", ex.Message)
     End Sub
 
 End Class
