@@ -88,7 +88,39 @@ Public Class GatewayTests
         Assert.True(gateway.Gateway_FTP_UploadFile(source, "ftp://127.0.0.1:2121", name, "store", "store", False))
         Assert.True(gateway.Gateway_FTP_DownloadFile("ftp://127.0.0.1:2121", name, saved, "store", "store", False))
         Assert.Equal("Closing drawer", File.ReadAllText(saved))
+
+        ' With isShowUserUI True the progress window shows while each transfer runs; its Cancel fails the call.
+        Dim address As String = "", shown As New List(Of String)
+        Dim report As Action(Of Form) = Sub(f) shown.Add(f.Text & " " & UI.Find(Of Label)(f, "lblFile").Text.Replace(vbCrLf, " "))
+        File.WriteAllText(source, New String("x"c, 128 * 1024))
+        Using ftp = SlowFtp(address)
+            UI.OnForm("ProgressDialog", report, Nothing)
+            Assert.True(gateway.Gateway_FTP_UploadFile(source, address, "up-" & name, "store", "store", True))
+            UI.OnForm("ProgressDialog", report, Nothing)
+            Assert.True(gateway.Gateway_FTP_DownloadFile(address, "up-" & name, saved, "store", "store", True))
+            Assert.Equal(File.ReadAllText(source), File.ReadAllText(saved))
+            Assert.Equal({"Uploading... " & source & " to " & address & "/up-" & name, "Downloading... " & address & "/up-" & name & " to " & saved}, shown)
+            UI.OnForm("ProgressDialog", "cmdCancel")
+            UI.OnForm("MessageBoxForm", Sub(f) shown.Add(f.Text), "OK")
+            Assert.False(gateway.Gateway_FTP_UploadFile(source, address, "cancelled-" & name, "store", "store", True))
+            Assert.Equal(0, UI.Pending)
+            Assert.Equal("FTP: Failed to upload a file...", shown(2))
+            ftp.Kill()
+        End Using
     End Sub
+
+    ''' <summary>
+    ''' An FTP server of the test's own (pyftpdlib, user store/store, serving Folder) that sends and takes 32 KB a
+    ''' second, so that a transfer lasts long enough to be seen; address is ftp://127.0.0.1:port.
+    ''' </summary>
+    Private Function SlowFtp(ByRef address As String) As Process
+        Dim script As String = "import sys;from pyftpdlib import authorizers,handlers,servers;a=authorizers.DummyAuthorizer();a.add_user('store','store',sys.argv[1],perm='elradfmw');" &
+            "h=handlers.FTPHandler;h.authorizer=a;h.dtp_handler=handlers.ThrottledDTPHandler;h.dtp_handler.read_limit=h.dtp_handler.write_limit=32768;" &
+            "s=servers.FTPServer(('127.0.0.1',0),h);print(s.address[1],flush=True);s.serve_forever()"
+        Dim ftp = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-c """ & script & """ """ & Folder & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        address = "ftp://127.0.0.1:" & ftp.StandardOutput.ReadLine()
+        Return ftp
+    End Function
 
     <Fact>
     Public Sub PackMasterII_HandsBackTheContentsAndCharges()
