@@ -123,19 +123,23 @@ namespace DropOff {
 
                 if (_DropOff.Save_Packages(receipt)) {
                     string msg = "Packages were saved.";
-                    if (chkPrintReceipt.Checked && NO_PRINTER != cmbReceiptPrinter.Text) {
-                        _DropOff.Print_Receipt(receipt, cmbReceiptPrinter.Text, (int)numCopies.Value);
-                        msg += " The receipt was printed.";
-                    }
-                    if (chkEmail.Checked && string.Empty != txtEmail.Text.Trim()) {
-                        msg += _DropOff.Email_Receipt(receipt, txtEmail.Text.Trim()) ? " The receipt was emailed." : " The receipt was not emailed.";
-                    }
-                    if (chkSMS.Checked && chkSMS.Enabled) {
-                        msg += _DropOff.SMS_Notice(receipt) ? " The SMS was sent." : " The SMS was not sent.";
-                    }
                     packages = new List<_DropOff_ReceiptItem>();
                     lvPackages.Items.Clear();
                     load_CustomerNames();
+                    try {
+                        if (chkPrintReceipt.Checked && NO_PRINTER != cmbReceiptPrinter.Text) {
+                            _DropOff.Print_Receipt(receipt, cmbReceiptPrinter.Text, (int)numCopies.Value);
+                            msg += " The receipt was printed.";
+                        }
+                        if (chkEmail.Checked && string.Empty != txtEmail.Text.Trim()) {
+                            msg += _DropOff.Email_Receipt(receipt, txtEmail.Text.Trim()) ? " The receipt was emailed." : " The receipt was not emailed.";
+                        }
+                        if (chkSMS.Checked && chkSMS.Enabled) {
+                            msg += _DropOff.SMS_Notice(receipt) ? " The SMS was sent." : " The SMS was not sent.";
+                        }
+                    } catch (Exception ex) {
+                        msg += " Then it failed: " + ex.Message;
+                    }
                     _MyMsgBox.Informational(msg, "Saved!");
                 }
             } catch (Exception ex) {

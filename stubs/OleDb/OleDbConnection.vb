@@ -1,8 +1,9 @@
 ' Stand-in for System.Data.OleDb.OleDbConnection of the Access (Jet) OLE DB provider, which Mono lacks
 ' ("OleDb is not implemented"). The database a connection string names is an SQLite file, run through
 ' Mono.Data.Sqlite; the Jet SQL sent to it is translated by JetSql.vb. A path with a drive letter
-' (c:\Raldevia\RaldeVia.mdb) maps to $BACKEND_DRIVES/c/raldevia/raldevia.mdb (default ~/drives; Windows
-' paths ignore case, so the mapped part is lower-cased). A file that does not exist yet is created with
+' (c:\Raldevia\RaldeVia.mdb) is the file where Mono (MONO_IOMAP=all) opens the parts' other files of that
+' path: c:/Raldevia/RaldeVia.mdb under the working directory; with $BACKEND_DRIVES set, it maps to
+' $BACKEND_DRIVES/c/raldevia/raldevia.mdb (lower-cased: Windows paths ignore case). A file that does not exist yet is created with
 ' the tables of DbSchema.sql, the schema that ships with 007_DbCode and is copied beside the programs,
 ' and those of each DbSchema.<project>.sql another project ships beside it (MailBox's).
 ' With Extended Properties "text;..." the Data Source is a folder and its .csv/.txt files are tables.
@@ -138,15 +139,15 @@ Namespace System.Data.OleDb
         End Function
 
         ''' <summary>
-        ''' The file on this machine for a path the code names: a drive-letter path maps under
-        ''' $BACKEND_DRIVES (default ~/drives), lower-cased; other paths only get / for \.
+        ''' The file on this machine for a path the code names: a drive-letter path is taken under the working
+        ''' directory, as Mono takes it, or maps under $BACKEND_DRIVES when set, lower-cased; other paths only get / for \.
         ''' </summary>
         Friend Shared Function LocalPath(ByVal windowsPath As String) As String
             If windowsPath Is Nothing OrElse windowsPath.Trim.Length = 0 Then Throw New ArgumentException("The connection names no Data Source.")
             Dim p As String = windowsPath.Trim.Replace("\", "/")
             If p.Length >= 2 AndAlso Char.IsLetter(p(0)) AndAlso p(1) = ":"c Then
                 Dim root As String = Environment.GetEnvironmentVariable("BACKEND_DRIVES")
-                If String.IsNullOrEmpty(root) Then root = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "drives")
+                If String.IsNullOrEmpty(root) Then Return Path.GetFullPath(p)
                 Return Path.Combine(root, (p(0) & "/" & p.Substring(2).TrimStart("/"c)).ToLowerInvariant)
             End If
             Return p

@@ -21,18 +21,15 @@ public class DropOffTests : IDisposable {
 
     private static readonly string MailDir = Path.Combine(Environment.GetEnvironmentVariable("BACKEND_MAILDIR") ?? "/tmp/backend-mail", "new");
     private readonly string folder = Path.Combine(Path.GetTempPath(), "DropOff.Tests", Guid.NewGuid().ToString("N"));
-    private readonly string storeDb;
+    private string storeDb;
     private readonly string dropoffDb;
     private readonly string unique = Guid.NewGuid().ToString("N").Substring(0, 10);
     private readonly _baseContact customer = new _baseContact();
     private readonly List<string> shown = new List<string>();
 
     public DropOffTests() {
-        storeDb = Path.Combine(folder, "RaldeVia.mdb");
+        Store(Path.Combine(folder, "RaldeVia.mdb"));
         dropoffDb = Path.Combine(folder, "DropOff.mdb");
-        RaldeViaDb.path2db = storeDb;
-        Assert.True(RaldeViaDb.execute_cmd("UPDATE [Setup] SET [Name] = 'Ship Shop', [Email] = 'store@mail.example'"));
-        Assert.True(RaldeViaDb.execute_cmd("UPDATE [Setup2] SET [SMTPUserID] = 'store@mail.example', [SMTPServerName] = '127.0.0.1', [SMTPServerPort] = 2525"));
         RaldeVia_DropOffPackagesDb.path2db = dropoffDb;
         foreach (string sql in new[] { "INSERT INTO DropOff_Compensation (CarrierName, PackagingFee) VALUES ('UPS', 2.5), ('FedEx', 3)",
                                        "INSERT INTO DropOff_Packages (TrackingNo, CarrierName, CustomerName, DropOffDate) VALUES ('1Z100', 'UPS', 'Bob Old', #" + DateTime.Today.AddDays(-5).ToString("M/d/yyyy") + "#)",
@@ -51,6 +48,15 @@ public class DropOffTests : IDisposable {
         UI.Reset();
         CommonCode._Connection.CloseAllConnections();
         Directory.Delete(folder, true);
+        if (Directory.Exists("c:/DropOff.Tests/" + unique)) Directory.Delete("c:/DropOff.Tests/" + unique, true);
+    }
+
+    /// <summary>The store's database at path, with its name, address and mail account.</summary>
+    private void Store(string path) {
+        storeDb = path;
+        RaldeViaDb.path2db = storeDb;
+        Assert.True(RaldeViaDb.execute_cmd("UPDATE [Setup] SET [Name] = 'Ship Shop', [Email] = 'store@mail.example'"));
+        Assert.True(RaldeViaDb.execute_cmd("UPDATE [Setup2] SET [SMTPUserID] = 'store@mail.example', [SMTPServerName] = '127.0.0.1', [SMTPServerPort] = 2525"));
     }
 
     /// <summary>What the Gateway does with a customer (Gateway_DropOff_ShowManager).</summary>
@@ -118,6 +124,10 @@ public class DropOffTests : IDisposable {
 
     [Fact]
     public void DropOff_RecordsThePackage_PrintsAndMailsTheReceipt_AndSendsTheSMS() {
+        // The front end names the store by a drive path; its disclaimer is in the folder of that database file.
+        Store("c:\\DropOff.Tests\\" + unique + "\\RaldeVia.mdb");
+        Assert.True(File.Exists("c:/DropOff.Tests/" + unique + "/RaldeVia.mdb"));
+        File.WriteAllText("c:/DropOff.Tests/" + unique + "/DropOff_Disclaimer.txt", "Held for 30 days " + unique);
         string trackingNo = "1Z" + unique.ToUpper();
         DateTime since = DateTime.Now;
         AddPackage("UPS", trackingNo, "damaged box");
@@ -139,7 +149,32 @@ public class DropOffTests : IDisposable {
         Assert.Equal(new object[] { trackingNo, "UPS", "damaged box", 2.5, "clerk7" }, new[] { row["TrackingNo"], row["CarrierName"], row["Notes"], row["PackagingFee"], row["ClerkID"] });
         Assert.Contains("Ann Lee", PrintedPdf(since, trackingNo));
         Assert.Contains(trackingNo, Received(customer.Email));
+        Assert.Contains("Held for 30 days " + unique, Received(customer.Email));
         Assert.Contains(trackingNo, Received("555010" + unique.Substring(0, 4) + customer.CellDomain));
+    }
+
+    [Fact]
+    public void DropOff_WhoseMailFails_SavesThePackagesOnce_AndClearsTheList() {
+        Assert.True(RaldeViaDb.execute_cmd("UPDATE [Setup] SET [Email] = ''"));
+        string trackingNo = "1Z" + unique.ToUpper();
+        AddPackage("UPS", trackingNo, "");
+        UI.OnForm("DropOffManager", f => {
+            UI.Find<CheckBox>(f, "chkPrintReceipt").Checked = false;
+            UI.Find<CheckBox>(f, "chkEmail").Checked = true;
+            UI.Find<CheckBox>(f, "chkSMS").Checked = false;
+        }, "cmdDropOff");
+        Answer();
+        UI.OnForm("DropOffManager", null, "cmdDropOff");
+        Answer();
+        UI.OnForm("DropOffManager", null, "cmdClose");
+        Open();
+
+        Assert.Equal(0, UI.Pending);
+        Assert.StartsWith("Saved!: Packages were saved. Then it failed: ", shown[0]);
+        Assert.Equal("No Packages!: Add the packages the customer drops off.", shown[1]);
+        DataTable packages = null;
+        Assert.True(_DropOff.Read_Packages(DateTime.Today, DateTime.Today, "Ann Lee", ref packages));
+        Assert.Equal(new object[] { trackingNo }, packages.Rows.Cast<DataRow>().Select(r => r["TrackingNo"]).ToArray());
     }
 
     [Fact]
