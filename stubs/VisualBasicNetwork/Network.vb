@@ -88,8 +88,12 @@ Namespace My
             If err IsNot Nothing Then Throw err
         End Sub
 
-        ''' <summary>The bytes so far, and the bar at bytes of total when total is known (not -1).</summary>
+        ''' <summary>
+        ''' The bytes so far, and the bar at bytes of total when total is known (not -1). A report that comes after the
+        ''' end (Mono posts them out of order) finds the window gone.
+        ''' </summary>
         Private Shared Sub showProgress(ByVal pbProgress As ProgressBar, ByVal lblProgress As Label, ByVal bytes As Long, ByVal total As Long)
+            If lblProgress.IsDisposed Then Return
             lblProgress.Text = Format(bytes, "#,0") & If(total > 0, " of " & Format(total, "#,0"), "") & " bytes"
             If total > 0 Then pbProgress.Value = CInt(Math.Min(100, 100 * bytes \ total))
         End Sub
