@@ -66,7 +66,8 @@ Namespace My
                                                                   window.Close()
                                                               End Sub
                 ' Mono's WebClient tells no upload size, nor the size of an FTP download until it ends.
-                AddHandler client.UploadProgressChanged, Sub(sender, e) showProgress(pbProgress, lblProgress, e.BytesSent, New FileInfo(fileName).Length)
+                Dim uploadSize As Long = If(isUpload, New FileInfo(fileName).Length, -1)
+                AddHandler client.UploadProgressChanged, Sub(sender, e) showProgress(pbProgress, lblProgress, e.BytesSent, uploadSize)
                 AddHandler client.DownloadProgressChanged, Sub(sender, e) showProgress(pbProgress, lblProgress, e.BytesReceived, e.TotalBytesToReceive)
                 AddHandler client.UploadFileCompleted, Sub(sender, e) completed(sender, e)
                 AddHandler client.DownloadFileCompleted, completed
