@@ -61,6 +61,7 @@ Public Class ReportPreviewDialog
             If String.Empty = cmbPrinterName.Text Then
                 _MyMsgBox.Exclamational("Select a printer from the drop-down list!", "Printer Required!")
                 'Do Nothing - but do not close this window
+                Me.Cursor = Cursors.Default
                 Exit Sub
             End If
 
@@ -83,6 +84,7 @@ Public Class ReportPreviewDialog
             If String.Empty = cmbPrinterName.Text Then
                 _MyMsgBox.Exclamational("Select a printer from the drop-down list!", "Printer Required!")
                 'Do Nothing - but do not close this window
+                Me.Cursor = Cursors.Default
                 Exit Sub
             End If
 
