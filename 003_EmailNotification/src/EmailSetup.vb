@@ -90,6 +90,7 @@ Public Class EmailSetup
                 cmbFileName.Items.Add(item)
             End While
         End If
+        If reader IsNot Nothing Then reader.Close()
     End Sub
 
     ''' <summary>
@@ -356,7 +357,7 @@ Public Class EmailSetup
                     Dim item As _NotificationObject = DirectCast(cmbFileName.SelectedItem, _NotificationObject)
 
                     'delete file
-                    If _Files.Delete_File(item.FileName, True) Then
+                    If _Files.Delete_File(_EmailSetup.NotificationsFolder & item.FileName, True) Then
                         'copy original file
                         If _Files.CopyFile_ToNewFolder(_EmailSetup.NotificationsBINFolder & _
                                 item.FileName, _
