@@ -124,10 +124,10 @@ Public Class TestForm
 
 
     Private Sub cmdTestPDF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTestPDF.Click
+        Dim sd_reader As OleDbDataReader = Nothing
         Try
             Dim SMTP_Set As New _MySMTP_MailObject
             Dim HtmlFileContent As String = String.Empty
-            Dim sd_reader As OleDbDataReader = Nothing
 
             DbCode.RaldeViaDb.path2db = "H:\My Projects\RaldeVia\RaldeVia.mdb"
 
@@ -162,10 +162,11 @@ Public Class TestForm
                     End If
                 End With
             End If
-            DbCode.RaldeViaDb.Close_dreader(sd_reader)
             SMTP_Set = Nothing
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If sd_reader IsNot Nothing Then DbCode.RaldeViaDb.Close_dreader(sd_reader)
         End Try
     End Sub
 
