@@ -148,6 +148,7 @@ Public Class AddressValidation
             ' Clear before requesting so that a failed request leaves blank fields rather than the
             ' previous result and its highlights.
             clear_VerifiedAddress()
+            cmdApply.Enabled = False
 
             If cmdResubmit.Text = "Dial-A-Zip" Then
                 picEndicia.Visible = True
@@ -155,6 +156,7 @@ Public Class AddressValidation
                 If EndiciaWeb._EndiciaWeb.Request_DialAZip(FedEx_Data2XML.Path_SaveDocXML, _FedExWeb.original) Then
                     read_VerifiedAddress(EndiciaWeb._EndiciaWeb.verified)
                     read_VerifiedCodes_Endicia()
+                    cmdApply.Enabled = True
                 End If
             Else
                 picEndicia.Visible = False
@@ -162,6 +164,7 @@ Public Class AddressValidation
                 If _FedExWeb.Request_AddressValidation(_FedExWeb.original) Then
                     read_VerifiedAddress(_FedExWeb.verified)
                     read_VerifiedCodes_FedEx()
+                    cmdApply.Enabled = True
                 End If
             End If
 
