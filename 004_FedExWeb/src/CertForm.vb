@@ -37,12 +37,12 @@ Public Class CertForm
 
         If ofd_GetFilePath("Comma Delimited Text files (*.csv;*.txt)|*.csv;*.txt", path2source, onlyfilename) Then 'locate the source2datafile
             If _Connection.GetDataAdapter(_Connection.DBTYPE.EXCELCSV, path2source, adapter2datafile, tablename2fill, recs_affected) Then
-                ' Fill returns the rows added; an empty file leaves the grid unbound and the
+                ' Fill returns the rows added; an empty file binds nothing new and the
                 ' function returns False.
+                dtable.Reset()
                 If (adapter2datafile.Fill(dtable) > 0) Then
-                    ' dtable can belong to only one DataSet, so a second successful load throws
-                    ' here and the click handler shows the message.
-                    dset.Tables.Add(dtable)
+                    ' dtable can belong to only one DataSet, so it is added on the first load only.
+                    If dtable.DataSet Is Nothing Then dset.Tables.Add(dtable)
                     DGV.DataSource = dtable
                     DGV.AutoResizeColumns()
                     Return True
