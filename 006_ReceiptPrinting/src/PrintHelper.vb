@@ -20,10 +20,13 @@ Public Class PrintHelper
     End Sub
 
     Private Sub PrintPageHandler(ByVal sender As Object, ByVal args As Printing.PrintPageEventArgs)
-        Dim f As New System.Drawing.Font("Merchant Copy Doublesize", 6) ' print in the font we need.
+        Using f As New System.Drawing.Font("Merchant Copy Doublesize", 6) ' print in the font we need.
+            Using rf As New System.Drawing.Font(f, System.Drawing.FontStyle.Regular)
 
-        args.Graphics.DrawString(TextToBePrinted, _
-            New System.Drawing.Font(f, System.Drawing.FontStyle.Regular), _
-            Brushes.Black, 5, 5)
+                args.Graphics.DrawString(TextToBePrinted, _
+                    rf, _
+                    Brushes.Black, 5, 5)
+            End Using
+        End Using
     End Sub
 End Class
