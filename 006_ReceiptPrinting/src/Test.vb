@@ -80,7 +80,7 @@ Public Class Test
             .UnderlineOn()
             .WriteChars("Total")
             .UnderlineOff()
-            .GotoSixth(5)
+            .GotoSixth(6)
             .WriteChars(Rnd() * 300 \ 1 & " JD(s)")
             .CutPaper()
             .EndDoc()
