@@ -19,6 +19,8 @@ Public Module _Receipt
 
     Private Sub preview_FromFile(ByVal filename As String, ByVal printerName As String, ByVal msg2show As Boolean)
         Dim fileContent As String = String.Empty 'read the file into memory
+        Preview.txtPreview.Text = String.Empty 'clear any earlier preview before reading
+        Preview.txtPreview.Tag = printerName
         If CommonCode._Files.ReadFile_ToEnd(filename, msg2show, fileContent) = False Then Exit Sub
 
         Preview.txtPreview.Text = fileContent 'fill preview form
