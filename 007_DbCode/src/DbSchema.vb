@@ -297,7 +297,7 @@ Public Module DbSchema
             Case Data.OleDb.OleDbType.Integer
                 Return 4
             Case Data.OleDb.OleDbType.Double
-                Return 6
+                Return 8
             Case Data.OleDb.OleDbType.VarChar
                 Return 255
             Case Else
