@@ -75,6 +75,7 @@ Public Module EmailNotificationsDb
             If dreader.Read Then
                 If Not IsDBNull(dreader(0)) Then retvalue = dreader(0)
             End If
+            Close_dreader(dreader)
         Else
             Throw New ArgumentException(msg)
         End If
