@@ -169,6 +169,8 @@ Public Module RaldeViaDb
         Dim dreader As OleDb.OleDbDataReader = Nothing
         If get_dreader(sql2exe, dreader, False) Then
             Create_DataSet_GarvoVia = _DataSet.Build_DataSet(dtablename, dreader, dset)
+        Else
+            _Connection.CloseDataReader(dreader)
         End If
         dreader = Nothing
     End Function
@@ -215,9 +217,9 @@ Public Module RaldeViaDb
                     .Email = _Convert.Null2DefaultValue(dreader("Email"), "")
                 End With
             End If
-            dreader.Close()
             Setup_GetAddress_StoreOwner = objContact.CompanyName.Length > 0
         End If
+        dreader.Close()
     End Function
     ''' <summary>
     ''' val is left unchanged when there is no Setup row. A Null threshold becomes 0.
@@ -272,13 +274,14 @@ Public Module RaldeViaDb
         Return cupon
     End Function
     ''' <summary>
-    ''' Returns True when there is no Setup row. Otherwise the stored text is converted to Boolean.
+    ''' Returns True when there is no Setup row or the value is Null. Otherwise the stored text is converted
+    ''' to Boolean.
     ''' </summary>
     Public Function Setup_GetShipAddressOnOffOptions() As Boolean
         Dim shipAddr As Boolean = True
         Dim sql2exe As String = "Select ShipAddress From [Setup] Where [ID]>0"
         Dim s As String = String.Empty
-        If get_dreader_onevalue(sql2exe, s) Then
+        If get_dreader_onevalue(sql2exe, s) AndAlso 0 < s.Length Then
             Return s
         End If
         Return shipAddr
@@ -303,6 +306,7 @@ Public Module RaldeViaDb
             pickupLocation = _Convert.Null2DefaultValue(dreader(fldPickUp_Location), "")
             pickupInstructions = _Convert.Null2DefaultValue(dreader(fldPickUp_Instructions), "")
         End If
+        _Connection.CloseDataReader(dreader)
     End Function
     ''' <summary>
     ''' The reader comes back already on the first row and the caller must close it. The same holds
@@ -401,9 +405,9 @@ Public Module RaldeViaDb
                     .Email = _Convert.Null2DefaultValue(dreader("EMail"), "")
                 End With
             End If
-            dreader.Close()
             Contacts_GetAddress = objContact.ContactID > 0
         End If
+        dreader.Close()
     End Function
     ''' <summary>
     ''' Appends to the list passed in and does not clear it first.
@@ -422,6 +426,7 @@ Public Module RaldeViaDb
                 obj.Add(objContact)
             Loop
         End If
+        _Connection.CloseDataReader(dreader)
     End Function
     Public Function Contacts_GetCompanyNames(ByRef dreader As OleDb.OleDbDataReader) As Boolean
         Dim sql2exe As String = "Select [ID], [Name] From Contacts Order by [Name]"
@@ -451,6 +456,7 @@ Public Module RaldeViaDb
         If get_dreader(sql, dreader, True) Then
             quijotes = dreader(0)
         End If
+        _Connection.CloseDataReader(dreader)
         Return quijotes
     End Function
     ''' <summary>
@@ -522,6 +528,8 @@ Public Module RaldeViaDb
             .Qry_UPDATE("Country", obj.Country, .TXT_, True, False, "Contacts", "[ID]=" & obj.ContactID.ToString, 1)
             If "United States" <> obj.Country Then
                 .Qry_UPDATE("International", Convert.ToString(True), .NUM_, False, False, "UNITS", "VLUID <> 0", 1)
+            Else
+                .Qry_UPDATE("International", Convert.ToString(False), .NUM_, False, False, "UNITS", "VLUID <> 0", 1)
             End If
             If String.Empty = obj.CompanyName Then
                 .Qry_UPDATE("Name", obj.LNameFName, .TXT_, False, False, "UNITS", "VLUID <> 0", 1)
@@ -595,6 +603,7 @@ Public Module RaldeViaDb
                 Contacts_Delete_Transactions(contactID, dreader(0).ToString)
             Loop
         End If
+        _Connection.CloseDataReader(dreader)
         isDeleted = True
         Return isDeleted
     End Function
