@@ -374,32 +374,41 @@ Public Module RaldeviaSetupDb
         Dim return_ As Boolean = False
         Dim dtable As System.Data.DataTable
         Dim iTable As Integer
+        Dim allSaved As Boolean = True
+        Dim tableSaved As Boolean
 
         For iTable = 0 To dset.Tables.Count - 1
             ' GetChanges returns a copy holding only Modified rows, so Added and Deleted rows are
-            ' never written. Because the adapter accepts changes on the copy, the rows in dset
-            ' itself keep their Modified state after saving.
+            ' never written. The adapter accepts changes on the copy, so the saved rows in dset
+            ' itself are accepted separately below.
             dtable = dset.Tables(iTable).GetChanges(DataRowState.Modified)
             If dtable IsNot Nothing AndAlso dtable.Rows.Count > 0 Then
                 CommonCode._Debug.Print_(New String() {"Updating: " & dtable.TableName})
+                tableSaved = False
                 ' Carriers and CarrierServices have a single key field. Every other table loaded
                 ' here has "Carrier" in its name and is saved with two key fields.
                 If dtable.TableName = "Carriers" Or dtable.TableName = "CarrierServices" Then
                     'Group of tables that save the same way
-                    Update_Carriers(dtable)
+                    tableSaved = Update_Carriers(dtable)
+                    allSaved = allSaved And tableSaved
                 ElseIf dtable.TableName.Contains("Carrier") Then
-                    Update_CarrierSettings(dtable)
+                    tableSaved = Update_CarrierSettings(dtable)
+                    allSaved = allSaved And tableSaved
                 Else
                     ' Reached only by a modified table without "Carrier" in its name; that table
                     ' is skipped and not saved.
                     CommonCode._Debug.PrintError_(New String() {"MasterSetup.save_Changes(): " & dtable.TableName & " table has no Update Method programmed..."})
                 End If
+                If tableSaved Then
+                    For Each drow As System.Data.DataRow In dset.Tables(iTable).Select(String.Empty, String.Empty, System.Data.DataViewRowState.ModifiedCurrent)
+                        drow.AcceptChanges()
+                    Next
+                End If
             End If
         Next
 
-        ' This result does not depend on the updates above; it is True whenever the loop
-        ' completes.
-        return_ = True
+        ' This result is False when any attempted update wrote no rows or could not connect.
+        return_ = allSaved
         Return return_
     End Function
 
