@@ -41,11 +41,15 @@ Public Module TicketRiteDb
         ' Cleared first so a caller's earlier value is never returned on a miss.
         retvalue = Nothing
         If _Connection.GetDataReader(1, path2db, sql2exe, dreader, errmsg, String.Empty) Then
-            If dreader.Read Then
-                If Not IsDBNull(dreader.Item(0)) Then
-                    retvalue = dreader.Item(0)
+            Try
+                If dreader.Read Then
+                    If Not IsDBNull(dreader.Item(0)) Then
+                        retvalue = dreader.Item(0)
+                    End If
                 End If
-            End If
+            Finally
+                dreader.Close()
+            End Try
         Else
             Throw (New ArgumentException(errmsg))
         End If
