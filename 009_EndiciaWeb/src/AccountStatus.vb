@@ -96,7 +96,7 @@ Public Class AccountStatus
 
         Catch ex As Web.Services.Protocols.SoapException
             ' The service's own message is taken from the last child of the SOAP fault detail.
-            ErrorMessage(ex.Detail.LastChild.InnerText, ex.Message, "")
+            ErrorMessage(If(ex.Detail?.LastChild?.InnerText, ex.Message), ex.Message, "")
         Catch ex As Exception
             ErrorMessage(ex, "Failed to create a Account Status request...", "")
         End Try
@@ -135,7 +135,7 @@ Public Class AccountStatus
             ' True for a zero status even when no account data came back.
             status = (response.Status = 0)
         Catch ex As Web.Services.Protocols.SoapException
-            ErrorMessage(ex.Detail.LastChild.InnerText, ex.Message, "")
+            ErrorMessage(If(ex.Detail?.LastChild?.InnerText, ex.Message), ex.Message, "")
         Catch ex As Exception
             ErrorMessage(ex, "Failed to get a response to Account Status request...", "")
         End Try
