@@ -122,13 +122,16 @@ Public Class ChangePassPhrase
             If Not _Files.IsFileExist(String.Format("{0}\no_xml.txt", hold_XMLdirpath), False) Then
                 Dim xml As New Xml.XmlDocument
                 xml.LoadXml(serializeShipRequest2string(changepass))
+                For Each node As XmlNode In xml.SelectNodes("//*[local-name()='PassPhrase' or local-name()='NewPassPhrase']")
+                    node.InnerText = String.Empty
+                Next
                 Save_XMLfile(xml, "ChangePassPhrase_request.xml")
             End If
 
             bOK = response_ChangePassPhrase(changepass)
 
         Catch ex As System.Web.Services.Protocols.SoapException
-            ErrorMessage(ex.Detail.LastChild.InnerText, ex.Message, "")
+            ErrorMessage(If(ex.Detail?.LastChild?.InnerText, ex.Message), ex.Message, "")
         Catch ex As Exception
             ErrorMessage(ex, "Failed to create a Change Pass Phrase request...", "")
         End Try
@@ -158,7 +161,7 @@ Public Class ChangePassPhrase
             bOK = response.Status = 0
 
         Catch ex As System.Web.Services.Protocols.SoapException
-            ErrorMessage(ex.Detail.LastChild.InnerText, ex.Message, "")
+            ErrorMessage(If(ex.Detail?.LastChild?.InnerText, ex.Message), ex.Message, "")
         Catch ex As Exception
             ErrorMessage(ex, "Failed to get a response to Change Pass Phrase request...", "")
         End Try
@@ -218,6 +221,9 @@ Public Class ChangePassPhrase
                 ' The database is written only after the service reports success, so the stored
                 ' phrase does not get ahead of the service.
                 If request_ChangePassPhrase(passPraseRequest) Then
+                    passPraseRequest.CertifiedIntermediary.PassPhrase = passPraseRequest.NewPassPhrase
+                    txtChangeFrom.Text = passPraseRequest.NewPassPhrase
+                    cmdApply_UpdateCaption(True)
                     If objEndiciaCredentials.LabelSize = "DYMO Roll" Then
                         bOK = save_PassPhrase_DYMO(passPraseRequest.NewPassPhrase)
                     Else
@@ -236,26 +242,27 @@ Public Class ChangePassPhrase
 
         Catch ex As Exception
             ErrorMessage(ex, "Failed to apply Endicia Change Pass Phrase...", "")
+            cmdApply.Enabled = True
         End Try
 
     End Sub
 
     Private Sub cmdExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExit.Click
         ' On exit the request object holds the account and current phrase shown in the boxes.
-        passPraseRequest.CertifiedIntermediary.AccountID = txtAccount.Text
+        If passPraseRequest.CertifiedIntermediary IsNot Nothing Then passPraseRequest.CertifiedIntermediary.AccountID = txtAccount.Text
         passPraseRequest.NewPassPhrase = txtChangeFrom.Text
         Close()
     End Sub
 
     Private Sub txtChangeFrom_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtChangeFrom.TextChanged
         ' TextChanged also fires when Text is set by the designer or by Load. The guard skips
-        ' those calls until CertifiedIntermediary exists. Save mode is chosen when the phrase is
-        ' empty or differs from the stored one.
-        If Not (passPraseRequest Is Nothing OrElse passPraseRequest.CertifiedIntermediary Is Nothing) Then cmdApply_UpdateCaption(CBool(passPraseRequest.CertifiedIntermediary.PassPhrase <> txtChangeFrom.Text Or txtChangeFrom.Text.Length = 0))
+        ' those calls until CertifiedIntermediary exists. Save mode is chosen when the phrase or
+        ' the account is empty or differs from the stored one.
+        If Not (passPraseRequest Is Nothing OrElse passPraseRequest.CertifiedIntermediary Is Nothing) Then cmdApply_UpdateCaption(CBool(passPraseRequest.CertifiedIntermediary.PassPhrase <> txtChangeFrom.Text Or txtChangeFrom.Text.Length = 0 Or passPraseRequest.CertifiedIntermediary.AccountID <> txtAccount.Text Or txtAccount.Text.Length = 0))
     End Sub
 
     Private Sub txtAccount_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtAccount.TextChanged
-        If Not (passPraseRequest Is Nothing OrElse passPraseRequest.CertifiedIntermediary Is Nothing) Then cmdApply_UpdateCaption(CBool(passPraseRequest.CertifiedIntermediary.AccountID <> txtAccount.Text Or txtAccount.Text.Length = 0))
+        If Not (passPraseRequest Is Nothing OrElse passPraseRequest.CertifiedIntermediary Is Nothing) Then cmdApply_UpdateCaption(CBool(passPraseRequest.CertifiedIntermediary.AccountID <> txtAccount.Text Or txtAccount.Text.Length = 0 Or passPraseRequest.CertifiedIntermediary.PassPhrase <> txtChangeFrom.Text Or txtChangeFrom.Text.Length = 0))
     End Sub
 
     ''' <summary>
