@@ -26,6 +26,10 @@ Public Class ContentsExplanation
                 optSample.Checked = True
             Case "RETURNEDGOODS"
                 optReturnedGoods.Checked = True
+            Case "HUMANITARIANDONATION"
+                optDonation.Checked = True
+            Case "MERCHANDISE"
+                optMerchandise.Checked = True
             Case Else
                 optOther.Checked = True
         End Select
