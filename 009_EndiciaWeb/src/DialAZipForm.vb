@@ -207,6 +207,7 @@ Public Class DialAZipForm
             If _EndiciaWeb.Request_DialAZip(path2save, _EndiciaWeb.original) Then
                 'We successfully re-submitted...lets try to read the data for both original and verified address
                 'to give user the opportunity to try one more time
+                clear_VerifiedAddress()
                 read_VerifiedAddress()
 
                 'Clear out any existing codes...
