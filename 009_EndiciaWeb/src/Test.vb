@@ -782,6 +782,7 @@ Public Class Test
         ' With the default printer page unit of hundredths of an inch, the image is drawn 0.05 in
         ' from the left and 0.1 in from the top, scaled to 7.9 by 10.5 in.
         e.Graphics.DrawImage(img, 5, 10, 790, 1050)
+        img.Dispose()
     End Sub
 
 End Class
