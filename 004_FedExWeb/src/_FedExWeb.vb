@@ -105,7 +105,7 @@ Public Module _FedExWeb
             End With
         Catch eX As SoapException
             ' A SOAP fault is reported with the text of the last child element of its detail.
-            ErrorMessage(eX.Detail.LastChild.InnerText, eX.Message, "")
+            ErrorMessage(If(eX.Detail?.LastChild?.InnerText, eX.Message), eX.Message, "")
         Catch ex As Exception
             ErrorMessage(ex, "Failed to create a 'Register Web CSP User' request...", "")
         End Try
@@ -146,8 +146,8 @@ Public Module _FedExWeb
                 returnvalue = True
             End If
         Catch eX As SoapException
-            ErrorMessage(eX.Detail.LastChild.InnerText, eX.Message, "")
-            Print_(eX.Detail.LastChild.InnerText)
+            ErrorMessage(If(eX.Detail?.LastChild?.InnerText, eX.Message), eX.Message, "")
+            Print_(If(eX.Detail?.LastChild?.InnerText, eX.Message))
         Catch ex As Exception
             ErrorMessage(ex, "Failed to get a response for 'Register Web CSP User' request...", "")
         End Try
@@ -236,7 +236,7 @@ Public Module _FedExWeb
                 '
             End With
         Catch eX As SoapException
-            ErrorMessage(eX.Detail.LastChild.InnerText, eX.Message, "")
+            ErrorMessage(If(eX.Detail?.LastChild?.InnerText, eX.Message), eX.Message, "")
         Catch ex As Exception
             ErrorMessage(ex, "Failed to create a 'Subscription' request...", "")
         End Try
@@ -273,8 +273,8 @@ Public Module _FedExWeb
                 returnvalue = True
             End If
         Catch eX As SoapException
-            ErrorMessage(eX.Detail.LastChild.InnerText, eX.Message, "")
-            Print_(eX.Detail.LastChild.InnerText)
+            ErrorMessage(If(eX.Detail?.LastChild?.InnerText, eX.Message), eX.Message, "")
+            Print_(If(eX.Detail?.LastChild?.InnerText, eX.Message))
         Catch ex As Exception
             ErrorMessage(ex, "Failed to get a response for 'Subscription' request...", "")
         End Try
@@ -350,7 +350,7 @@ Public Module _FedExWeb
                 End If
             End With
         Catch eX As SoapException
-            ErrorMessage(eX.Detail.LastChild.InnerText, eX.Message, "")
+            ErrorMessage(If(eX.Detail?.LastChild?.InnerText, eX.Message), eX.Message, "")
         Catch ex As Exception
             ErrorMessage(ex, "Failed to create a 'Version Capture' request...", "")
         End Try
@@ -384,8 +384,8 @@ Public Module _FedExWeb
                 End If
             End If
         Catch eX As SoapException
-            ErrorMessage(eX.Detail.LastChild.InnerText, eX.Message, "")
-            Print_(eX.Detail.LastChild.InnerText)
+            ErrorMessage(If(eX.Detail?.LastChild?.InnerText, eX.Message), eX.Message, "")
+            Print_(If(eX.Detail?.LastChild?.InnerText, eX.Message))
         Catch ex As Exception
             ErrorMessage(ex, "Failed to get a response for 'Version Capture' request...", "")
         End Try
@@ -500,7 +500,7 @@ Public Module _FedExWeb
                 End If
             End If
         Catch eX As SoapException
-            ErrorMessage(eX.Detail.LastChild.InnerText, eX.Message, "")
+            ErrorMessage(If(eX.Detail?.LastChild?.InnerText, eX.Message), eX.Message, "")
         Catch ex As Exception
             ErrorMessage(ex, "Failed to create a 'Ship A Package' request...", "")
         End Try
@@ -623,8 +623,8 @@ Public Module _FedExWeb
                 End If
             End If
         Catch eX As SoapException
-            ErrorMessage(eX.Detail.LastChild.InnerText, eX.Message, "")
-            Print_(eX.Detail.LastChild.InnerText)
+            ErrorMessage(If(eX.Detail?.LastChild?.InnerText, eX.Message), eX.Message, "")
+            Print_(If(eX.Detail?.LastChild?.InnerText, eX.Message))
         Catch ex As Exception
             ErrorMessage(ex, "Failed to get a response for Ship-A-Package request...", "")
         End Try
@@ -721,7 +721,7 @@ Public Module _FedExWeb
             End If
 
         Catch eX As SoapException
-            ErrorMessage(eX.Detail.LastChild.InnerText, eX.Message, "")
+            ErrorMessage(If(eX.Detail?.LastChild?.InnerText, eX.Message), eX.Message, "")
         Catch ex As Exception
             ErrorMessage(ex, "Failed to create a 'Delete A Package' request...", "")
         End Try
@@ -751,8 +751,8 @@ Public Module _FedExWeb
                 Next
             End If
         Catch eX As SoapException
-            ErrorMessage(eX.Detail.LastChild.InnerText, eX.Message, "")
-            Print_(eX.Detail.LastChild.InnerText)
+            ErrorMessage(If(eX.Detail?.LastChild?.InnerText, eX.Message), eX.Message, "")
+            Print_(If(eX.Detail?.LastChild?.InnerText, eX.Message))
         Catch ex As Exception
             ErrorMessage(ex, "Failed to get a response for Delete-A-Package request...", "")
         End Try
@@ -854,7 +854,7 @@ Public Module _FedExWeb
             End If
             '
         Catch eX As SoapException
-            ErrorMessage(eX.Detail.LastChild.InnerText, eX.Message, "")
+            ErrorMessage(If(eX.Detail?.LastChild?.InnerText, eX.Message), eX.Message, "")
         Catch ex As Exception
             ErrorMessage(ex, "Failed to create a 'Rate & TimeInTransit' request...", "")
         End Try
@@ -967,8 +967,8 @@ Public Module _FedExWeb
                 Next
             End If
         Catch eX As SoapException
-            ErrorMessage(eX.Detail.LastChild.InnerText, eX.Message, "")
-            Print_(eX.Detail.LastChild.InnerText)
+            ErrorMessage(If(eX.Detail?.LastChild?.InnerText, eX.Message), eX.Message, "")
+            Print_(If(eX.Detail?.LastChild?.InnerText, eX.Message))
         Catch ex As Exception
             ErrorMessage(ex, "Failed to get a response for Rate & TimeInTransit request...", "")
         End Try
@@ -1103,7 +1103,7 @@ Public Module _FedExWeb
                 End If
             End If
         Catch eX As SoapException
-            ErrorMessage(eX.Detail.LastChild.InnerText, eX.Message, "")
+            ErrorMessage(If(eX.Detail?.LastChild?.InnerText, eX.Message), eX.Message, "")
         Catch ex As Exception
             ErrorMessage(ex, "Failed to create a Address Validation request...", "")
         End Try

@@ -58,7 +58,7 @@ Public Module _FedEx_OneRate
                 End If
             End If
         Catch eX As SoapException
-            ErrorMessage(eX.Detail.LastChild.InnerText, eX.Message, "")
+            ErrorMessage(If(eX.Detail?.LastChild?.InnerText, eX.Message), eX.Message, "")
         Catch ex As Exception
             ErrorMessage(ex, "Failed to create a 'One Rate & TimeInTransit' request...", "")
         End Try
@@ -111,8 +111,8 @@ Public Module _FedEx_OneRate
                 Next
             End If
         Catch eX As SoapException
-            ErrorMessage(eX.Detail.LastChild.InnerText, eX.Message, "")
-            Print_(eX.Detail.LastChild.InnerText)
+            ErrorMessage(If(eX.Detail?.LastChild?.InnerText, eX.Message), eX.Message, "")
+            Print_(If(eX.Detail?.LastChild?.InnerText, eX.Message))
         Catch ex As Exception
             ErrorMessage(ex, "Failed to get a response for One Rate & TimeInTransit request...", "")
         End Try

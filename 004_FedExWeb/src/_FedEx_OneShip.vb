@@ -55,7 +55,7 @@ Public Module _FedEx_OneShip
                 End If
             End If
         Catch eX As SoapException
-            ErrorMessage(eX.Detail.LastChild.InnerText, eX.Message, "")
+            ErrorMessage(If(eX.Detail?.LastChild?.InnerText, eX.Message), eX.Message, "")
         Catch ex As Exception
             ErrorMessage(ex, "Failed to create a 'One Rate Ship A Package' request...", "")
         End Try
@@ -76,8 +76,8 @@ Public Module _FedEx_OneShip
                 read_CompletedShipmentDetail(webreply.CompletedShipmentDetail, pack_sequence, vb_response)
             End If
         Catch eX As SoapException
-            ErrorMessage(eX.Detail.LastChild.InnerText, eX.Message, "")
-            Print_(eX.Detail.LastChild.InnerText)
+            ErrorMessage(If(eX.Detail?.LastChild?.InnerText, eX.Message), eX.Message, "")
+            Print_(If(eX.Detail?.LastChild?.InnerText, eX.Message))
         Catch ex As Exception
             ErrorMessage(ex, "Failed to get a response for One Rate Ship-A-Package request...", "")
         End Try

@@ -26,7 +26,7 @@ Public Module _FedEx_OpenShip
                 If webreply.CompletedShipmentDetail IsNot Nothing Then read_CompletedShipmentDetail(webreply.CompletedShipmentDetail, 1, vb_response)
             End If
         Catch eX As SoapException
-            ErrorMessage(eX.Detail.LastChild.InnerText, eX.Message, "")
+            ErrorMessage(If(eX.Detail?.LastChild?.InnerText, eX.Message), eX.Message, "")
         Catch ex As Exception
             ErrorMessage(ex, "Failed to create an open shipment...", "")
         End Try
@@ -48,7 +48,7 @@ Public Module _FedEx_OpenShip
                 If webreply.CompletedShipmentDetail IsNot Nothing Then read_CompletedShipmentDetail(webreply.CompletedShipmentDetail, 1, vb_response)
             End If
         Catch eX As SoapException
-            ErrorMessage(eX.Detail.LastChild.InnerText, eX.Message, "")
+            ErrorMessage(If(eX.Detail?.LastChild?.InnerText, eX.Message), eX.Message, "")
         Catch ex As Exception
             ErrorMessage(ex, "Failed to add packages to the open shipment...", "")
         End Try
@@ -74,7 +74,7 @@ Public Module _FedEx_OpenShip
                 End If
             Next
         Catch eX As SoapException
-            ErrorMessage(eX.Detail.LastChild.InnerText, eX.Message, "")
+            ErrorMessage(If(eX.Detail?.LastChild?.InnerText, eX.Message), eX.Message, "")
         Catch ex As Exception
             ErrorMessage(ex, "Failed to edit a package of the open shipment...", "")
         End Try
@@ -95,7 +95,7 @@ Public Module _FedEx_OpenShip
                 returnvalue = read_Notifications(webreply.Notifications, vb_response.ShipmentAlerts)
             End If
         Catch eX As SoapException
-            ErrorMessage(eX.Detail.LastChild.InnerText, eX.Message, "")
+            ErrorMessage(If(eX.Detail?.LastChild?.InnerText, eX.Message), eX.Message, "")
         Catch ex As Exception
             ErrorMessage(ex, "Failed to delete packages from the open shipment...", "")
         End Try
@@ -117,7 +117,7 @@ Public Module _FedEx_OpenShip
                 If webreply.CompletedShipmentDetail IsNot Nothing Then read_CompletedShipmentDetail(webreply.CompletedShipmentDetail, 1, vb_response)
             End If
         Catch eX As SoapException
-            ErrorMessage(eX.Detail.LastChild.InnerText, eX.Message, "")
+            ErrorMessage(If(eX.Detail?.LastChild?.InnerText, eX.Message), eX.Message, "")
         Catch ex As Exception
             ErrorMessage(ex, "Failed to confirm the open shipment...", "")
         End Try
@@ -133,7 +133,7 @@ Public Module _FedEx_OpenShip
                 returnvalue = read_Notifications(webreply.Notifications, vb_response.ShipmentAlerts)
             End If
         Catch eX As SoapException
-            ErrorMessage(eX.Detail.LastChild.InnerText, eX.Message, "")
+            ErrorMessage(If(eX.Detail?.LastChild?.InnerText, eX.Message), eX.Message, "")
         Catch ex As Exception
             ErrorMessage(ex, "Failed to delete the open shipment...", "")
         End Try

@@ -92,7 +92,7 @@ Public Class BuyingPostage
 
             rc = response_Recredit(request)
         Catch se As System.Web.Services.Protocols.SoapException
-            ErrorMessage(se.Detail.LastChild.InnerText, se.Message, "")
+            ErrorMessage(If(se.Detail?.LastChild?.InnerText, se.Message), se.Message, "")
         Catch ex As Exception
             ErrorMessage(ex, "Failed to create a Buy Postage request...", "")
         End Try
@@ -134,7 +134,7 @@ Public Class BuyingPostage
             ' Success means Status 0 only.
             rc = (0 = response.Status)
         Catch se As System.Web.Services.Protocols.SoapException
-            ErrorMessage(se.Detail.LastChild.InnerText, se.Message, "")
+            ErrorMessage(If(se.Detail?.LastChild?.InnerText, se.Message), se.Message, "")
         Catch ex As Exception
             ErrorMessage(ex, "Failed to get a response to Buy Postage request...", "")
         End Try
@@ -229,7 +229,7 @@ Public Class BuyingPostage
             ' As with the recredit, the request file is written whether or not the call succeeds.
             rc = response_AccountStatus(accstatus)
         Catch se As System.Web.Services.Protocols.SoapException
-            ErrorMessage(se.Detail.LastChild.InnerText, se.Message, "")
+            ErrorMessage(If(se.Detail?.LastChild?.InnerText, se.Message), se.Message, "")
         Catch ex As Exception
             ErrorMessage(ex, "Failed to create a Account Status request...", "")
         End Try
@@ -267,7 +267,7 @@ Public Class BuyingPostage
 
             rc = (0 = response.Status)
         Catch se As System.Web.Services.Protocols.SoapException
-            ErrorMessage(se.Detail.LastChild.InnerText, se.Message, "")
+            ErrorMessage(If(se.Detail?.LastChild?.InnerText, se.Message), se.Message, "")
         Catch ex As Exception
             ErrorMessage(ex, "Failed to get a response to Account Status request...", "")
         End Try

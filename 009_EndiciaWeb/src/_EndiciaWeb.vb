@@ -159,7 +159,7 @@ Public Module _EndiciaWeb
                 Next
             End If
         Catch eX As SoapException
-            ErrorMessage(eX.Detail.LastChild.InnerText, eX.Message, "")
+            ErrorMessage(If(eX.Detail?.LastChild?.InnerText, eX.Message), eX.Message, "")
         Catch ex As Exception
             ErrorMessage(ex, "Failed to create a 'Ship A Package' request...", "")
         End Try
@@ -370,7 +370,7 @@ Public Module _EndiciaWeb
                 End If
             End If
         Catch eX As SoapException
-            ErrorMessage(eX.Detail.LastChild.InnerText, eX.Message, "")
+            ErrorMessage(If(eX.Detail?.LastChild?.InnerText, eX.Message), eX.Message, "")
         Catch ex As Exception
             ErrorMessage(ex, "Failed to create a DYMO Stamps request...", "")
         End Try
@@ -448,7 +448,7 @@ Public Module _EndiciaWeb
                 End If
             End If
         Catch eX As SoapException
-            ErrorMessage(eX.Detail.LastChild.InnerText, eX.Message, "")
+            ErrorMessage(If(eX.Detail?.LastChild?.InnerText, eX.Message), eX.Message, "")
         Catch ex As Exception
             ErrorMessage(ex, "Failed to create a Package Pickup request...", "")
         End Try
@@ -481,7 +481,7 @@ Public Module _EndiciaWeb
                 End If
             End If
         Catch eX As SoapException
-            ErrorMessage(eX.Detail.LastChild.InnerText, eX.Message, "")
+            ErrorMessage(If(eX.Detail?.LastChild?.InnerText, eX.Message), eX.Message, "")
         Catch ex As Exception
             ErrorMessage(ex, "Failed to create a Package Pickup Cancel request...", "")
         End Try
@@ -555,7 +555,7 @@ Public Module _EndiciaWeb
                 End If
             End If
         Catch eX As SoapException
-            ErrorMessage(eX.Detail.LastChild.InnerText, eX.Message, "")
+            ErrorMessage(If(eX.Detail?.LastChild?.InnerText, eX.Message), eX.Message, "")
         Catch ex As Exception
             ErrorMessage(ex, "Failed to create a Package Status request...", "")
         End Try
@@ -596,7 +596,7 @@ Public Module _EndiciaWeb
                 End If
             End If
         Catch eX As SoapException
-            ErrorMessage(eX.Detail.LastChild.InnerText, eX.Message, "")
+            ErrorMessage(If(eX.Detail?.LastChild?.InnerText, eX.Message), eX.Message, "")
         Catch ex As Exception
             ErrorMessage(ex, "Failed to create a Refund request...", "")
         End Try
@@ -632,7 +632,7 @@ Public Module _EndiciaWeb
                 End If
             End If
         Catch eX As SoapException
-            ErrorMessage(eX.Detail.LastChild.InnerText, eX.Message, "")
+            ErrorMessage(If(eX.Detail?.LastChild?.InnerText, eX.Message), eX.Message, "")
         Catch ex As Exception
             ErrorMessage(ex, "Failed to create a SCAN form request...", "")
         End Try
