@@ -45,6 +45,12 @@ Public Class DbCodeTests
         Dim dreader As OleDbDataReader = Nothing
         Assert.True(RaldeViaDb.Contacts_GetCompanyNames("o'l", dreader))
         _Connection.CloseDataReader(dreader)
+        ' A contact moved home is no longer international.
+        added.Country = "United States"
+        Assert.True(RaldeViaDb.Contacts_Update(added))
+        Assert.True(RaldeViaDb.Contacts_GetAddress(added.ContactID, dreader) AndAlso dreader.Read())
+        Assert.False(CBool(dreader("International")))
+        _Connection.CloseDataReader(dreader)
 
         Assert.True(RaldeViaDb.Contacts_Delete(added.ContactID))
         Assert.False(RaldeViaDb.Contacts_Delete(added.ContactID))
@@ -110,6 +116,7 @@ Public Class DbCodeTests
         values.Rows(0)("SettingValue") = "456"
         Assert.True(RaldeviaSetupDb.IsModified_SetupData())
         Assert.True(RaldeviaSetupDb.Save_DataSetChanges())
+        Assert.False(RaldeviaSetupDb.IsModified_SetupData())
 
         Dim dreader As OleDbDataReader = Nothing
         Assert.True(RaldeviaSetupDb.Carriers_Load(dreader))

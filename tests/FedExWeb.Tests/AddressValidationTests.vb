@@ -67,6 +67,18 @@ Public Class AddressValidationTests
     End Sub
 
     <Fact>
+    Public Sub AFailedResubmit_LeavesNoVerifiedAddressToUse()
+        Dim contact = Sample.Contact("FedEx Canada", "80 Fedex", "Westmount", "QC", "H3Z2Y7", "CA", "")
+        Dim canUse As Boolean = True
+        UI.OnForm("AddressValidation", Sub(f) FedEx_Data2XML.Web_CspCredential_Key = "", "cmdResubmit")
+        UI.OnForm("MessageBoxForm", "OK")
+        UI.OnForm("AddressValidation", Sub(f) canUse = UI.Find(Of Button)(f, "cmdApply").Enabled, "cmdExit")
+        Assert.False(_FedExWeb.Submit_AddressValidation(contact))
+        Assert.Equal(0, UI.Pending)
+        Assert.False(canUse)
+    End Sub
+
+    <Fact>
     Public Sub DialAZip_ResubmitsAUsAddressThroughEndicia()
         Dim contact = Sample.Contact("Shipping Co.", "200 Oak Avenue", "Alameda", "CA", "94501", "US", "")
         Dim zip As String = Nothing, button As String = Nothing
