@@ -450,14 +450,14 @@ Public Module RaldeViaDb
     ''' Count(ID) always returns exactly one row and skips Null IDs.
     ''' </summary>
     Public Function Contacts_GetContactsCount() As Long
-        Dim quijotes As Long = 0
+        Dim count As Long = 0
         Dim dreader As OleDb.OleDbDataReader = Nothing
         Dim sql As String = "Select Count(ID) From Contacts"
         If get_dreader(sql, dreader, True) Then
-            quijotes = dreader(0)
+            count = dreader(0)
         End If
         _Connection.CloseDataReader(dreader)
-        Return quijotes
+        Return count
     End Function
     ''' <summary>
     ''' Only the string returned by the call whose fifth argument is True gets executed. Any new
