@@ -34,7 +34,7 @@ Public Module EmailNotificationsDb
         Dim isOk As Boolean = False
         Dim msg As String = String.Empty
 
-        If _Connection.GetDataReader(1, path2db, sql2exe, dreader, msg, String.Empty) Then
+        If _Connection.GetDataReader(_Connection._ACCESS_DB, path2db, sql2exe, dreader, msg, String.Empty) Then
             If isRead Then
                 isOk = dreader.Read
             Else
@@ -59,7 +59,7 @@ Public Module EmailNotificationsDb
         Dim msg As String = String.Empty
         Dim rowsAffected As Integer = 0
         ' A successful command that affects zero rows still returns False.
-        If _Connection.ExecuteCommand(1, path2db, sql2exe, rowsAffected, msg, String.Empty) Then
+        If _Connection.ExecuteCommand(_Connection._ACCESS_DB, path2db, sql2exe, rowsAffected, msg, String.Empty) Then
             Return rowsAffected > 0
         Else
             Throw New ArgumentException(msg)
@@ -71,7 +71,7 @@ Public Module EmailNotificationsDb
         Dim msg As String = String.Empty
         retvalue = Nothing
 
-        If _Connection.GetDataReader(1, path2db, sql2exe, dreader, msg, String.Empty) Then
+        If _Connection.GetDataReader(_Connection._ACCESS_DB, path2db, sql2exe, dreader, msg, String.Empty) Then
             If dreader.Read Then
                 If Not IsDBNull(dreader(0)) Then retvalue = dreader(0)
             End If

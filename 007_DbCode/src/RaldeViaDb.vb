@@ -63,7 +63,7 @@ Public Module RaldeViaDb
     ''' </summary>
     Private Function get_dreader(ByVal sql2exe As String, ByRef dreader As OleDb.OleDbDataReader, Optional ByVal is2read As Boolean = False) As Boolean
         Dim errNo As String = String.Empty
-        If _Connection.GetDataReader(1, path2db, sql2exe, dreader, errNo, String.Empty) Then
+        If _Connection.GetDataReader(_Connection._ACCESS_DB, path2db, sql2exe, dreader, errNo, String.Empty) Then
             get_dreader = dreader.HasRows
             If is2read Then
                 get_dreader = dreader.Read
@@ -119,7 +119,7 @@ Public Module RaldeViaDb
     Public Function execute_cmd(ByVal sql2exe As String) As Boolean
         Dim errText As String = String.Empty
         Dim recordUpdated As Integer = 0
-        If _Connection.ExecuteCommand(1, path2db, sql2exe, recordUpdated, errText, String.Empty) Then
+        If _Connection.ExecuteCommand(_Connection._ACCESS_DB, path2db, sql2exe, recordUpdated, errText, String.Empty) Then
             execute_cmd = recordUpdated > 0
         Else
             Throw New ArgumentException(errText)

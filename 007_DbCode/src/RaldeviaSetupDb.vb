@@ -17,7 +17,7 @@ Public Module RaldeviaSetupDb
 
         ' On success the reader is left open for the caller, which is responsible for closing it.
         ' On failure the driver's message is thrown as an ArgumentException.
-        If CommonCode._Connection.GetDataReader(1, path2db, sql2exe, dreader, msg2user, String.Empty) Then
+        If CommonCode._Connection.GetDataReader(CommonCode._Connection._ACCESS_DB, path2db, sql2exe, dreader, msg2user, String.Empty) Then
             return_ = dreader.HasRows
 
             ' When is2read is set, the result is whether the first row was read, replacing
@@ -64,7 +64,7 @@ Public Module RaldeviaSetupDb
         Dim num_ As Integer = 0
         Dim return_ As Boolean
 
-        If CommonCode._Connection.ExecuteCommand(1, path2db, sql2exe, num_, msg2user, String.Empty) Then
+        If CommonCode._Connection.ExecuteCommand(CommonCode._Connection._ACCESS_DB, path2db, sql2exe, num_, msg2user, String.Empty) Then
             ' Zero affected rows, such as a WHERE clause that matches nothing, returns False
             ' without throwing. Only a failed execution throws.
             return_ = num_ > 0
@@ -417,7 +417,7 @@ Public Module RaldeviaSetupDb
         Dim dconn As System.Data.OleDb.OleDbConnection = Nothing
         Dim return_ As Boolean
 
-        If CommonCode._Connection.GetConnection(1, path2db, dconn) Then
+        If CommonCode._Connection.GetConnection(CommonCode._Connection._ACCESS_DB, path2db, dconn) Then
             Dim fieldSize As Integer
             Dim keyField As String = String.Empty
             Dim settingType As System.Data.OleDb.OleDbType = DbSchema.Get_SettingOleDbTypeByTableName(dtable.TableName)
@@ -473,7 +473,7 @@ Public Module RaldeviaSetupDb
         Dim return_ As Boolean
         Dim dconn As System.Data.OleDb.OleDbConnection = Nothing
 
-        If CommonCode._Connection.GetConnection(1, path2db, dconn) Then
+        If CommonCode._Connection.GetConnection(CommonCode._Connection._ACCESS_DB, path2db, dconn) Then
             Dim fieldSize As Integer
             Dim keyField1 As String = String.Empty
             Dim keyField2 As String = String.Empty

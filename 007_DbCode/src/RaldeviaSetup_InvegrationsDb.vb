@@ -17,7 +17,7 @@ Public Module RaldeviaSetup_InvegrationsDb
         Dim return_ As System.Boolean = False
         Dim msg2user As String = String.Empty
 
-        If CommonCode._Connection.GetDataReader(1, path2db, sql2exe, dreader, msg2user, String.Empty) Then
+        If CommonCode._Connection.GetDataReader(CommonCode._Connection._ACCESS_DB, path2db, sql2exe, dreader, msg2user, String.Empty) Then
             If isRead Then
                 'isRead for (dreader.Read) 
                 'but (dreader.HasRows) used for specific tables if expectecing rows
@@ -55,7 +55,7 @@ Public Module RaldeviaSetup_InvegrationsDb
         Dim msg2user As String = String.Empty
         Dim num_ As Integer = 0
 
-        If CommonCode._Connection.ExecuteCommand(1, path2db, sql2exe, num_, msg2user, String.Empty) Then
+        If CommonCode._Connection.ExecuteCommand(CommonCode._Connection._ACCESS_DB, path2db, sql2exe, num_, msg2user, String.Empty) Then
             ' Zero affected rows returns False without throwing; only a failed execution throws.
             If num_ > 0 Then return_ = True
         Else
@@ -76,7 +76,7 @@ Public Module RaldeviaSetup_InvegrationsDb
         '''''''''''''''''''
 
         retvalue = Nothing
-        If CommonCode._Connection.GetDataReader(1, path2db, sql2exe, dreader, msg2user, String.Empty) Then
+        If CommonCode._Connection.GetDataReader(CommonCode._Connection._ACCESS_DB, path2db, sql2exe, dreader, msg2user, String.Empty) Then
             If dreader.Read Then
                 If Not IsDBNull(dreader.Item(0)) Then retvalue = dreader.Item(0)
             End If

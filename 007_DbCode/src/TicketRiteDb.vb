@@ -19,7 +19,7 @@ Public Module TicketRiteDb
     Private Function get_dreader(ByVal sql2exe As String, ByRef dreader As OleDbDataReader) As Boolean
         Dim errmsg As String = String.Empty
         ' False means the query ran but found no rows; connection or query errors throw instead.
-        If _Connection.GetDataReader(1, path2db, sql2exe, dreader, errmsg, String.Empty) Then
+        If _Connection.GetDataReader(_Connection._ACCESS_DB, path2db, sql2exe, dreader, errmsg, String.Empty) Then
             Return dreader.HasRows
         Else
             Throw (New ArgumentException(errmsg))
@@ -28,7 +28,7 @@ Public Module TicketRiteDb
     Private Function execute_cmd(ByVal sql2exe As String) As Boolean
         Dim errmsg As String = String.Empty
         Dim recds As Integer = 0
-        If _Connection.ExecuteCommand(1, path2db, sql2exe, recds, errmsg, String.Empty) Then
+        If _Connection.ExecuteCommand(_Connection._ACCESS_DB, path2db, sql2exe, recds, errmsg, String.Empty) Then
             ' Zero affected rows returns False rather than throwing.
             Return (recds > 0)
         Else
@@ -40,7 +40,7 @@ Public Module TicketRiteDb
         Dim errmsg As String = String.Empty
         ' Cleared first so a caller's earlier value is never returned on a miss.
         retvalue = Nothing
-        If _Connection.GetDataReader(1, path2db, sql2exe, dreader, errmsg, String.Empty) Then
+        If _Connection.GetDataReader(_Connection._ACCESS_DB, path2db, sql2exe, dreader, errmsg, String.Empty) Then
             Try
                 If dreader.Read Then
                     If Not IsDBNull(dreader.Item(0)) Then

@@ -20,7 +20,7 @@ Public Module ZipCodesDb
         Dim errmsg As String = String.Empty
         ' A failed query throws with the connection's message; a query that runs but matches
         ' nothing returns False.
-        If _Connection.GetDataReader(1, path2db, sql2exe, dreader, errmsg, String.Empty) Then
+        If _Connection.GetDataReader(_Connection._ACCESS_DB, path2db, sql2exe, dreader, errmsg, String.Empty) Then
             Return dreader.HasRows
         Else
             Throw (New ArgumentException(errmsg))
