@@ -90,7 +90,7 @@ Public Class EmailSetup
                 cmbFileName.Items.Add(item)
             End While
         End If
-        If reader IsNot Nothing Then reader.Close()
+        _Connection.CloseDataReader(reader)
     End Sub
 
     ''' <summary>

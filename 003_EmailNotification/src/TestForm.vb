@@ -166,7 +166,7 @@ Public Class TestForm
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            If sd_reader IsNot Nothing Then DbCode.RaldeViaDb.Close_dreader(sd_reader)
+            _Connection.CloseDataReader(sd_reader)
         End Try
     End Sub
 
