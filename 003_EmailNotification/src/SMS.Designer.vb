@@ -119,7 +119,7 @@ Partial Class SMS
         '
         'cmdSendSMS
         '
-        Me.cmdSendSMS.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.cmdSendSMS.DialogResult = System.Windows.Forms.DialogResult.None
         Me.cmdSendSMS.Font = New System.Drawing.Font("Arial Narrow", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmdSendSMS.ForeColor = System.Drawing.Color.Black
         Me.cmdSendSMS.Location = New System.Drawing.Point(64, 167)

@@ -142,6 +142,13 @@ Public Class EmailNotificationTests
                                     UI.Click(f, "cmdTestEmail")
                                 End Sub, Nothing)
         UI.OnForm("MsgBoxYesNo", "cmdYes")
+        ' Sent with no carrier, the SMS form asks for one and stays open for it.
+        UI.OnForm("SMS", Sub(f)
+                             UI.Find(Of ComboBox)(f, "cmbCellCarrier").Text = String.Empty
+                             UI.Find(Of MaskedTextBox)(f, "txtCellPhone").Text = phone
+                             UI.Click(f, "cmdSendSMS")
+                         End Sub, Nothing)
+        Answer("MsgBoxOK", "OK_Button")
         UI.OnForm("SMS", Sub(f)
                              Dim carrier As ComboBox = UI.Find(Of ComboBox)(f, "cmbCellCarrier")
                              carrier.SelectedIndex = carrier.FindStringExact("AT&T")
@@ -167,7 +174,7 @@ Public Class EmailNotificationTests
         _EmailSetup.Open_EmailSetupForm(folder)
 
         Assert.Equal(0, UI.Pending)
-        Assert.Equal({"Check Your Mailbox!: Email was sent successfully!", "Check Your Cell Phone!: SMS was sent successfully!",
+        Assert.Equal({"Check Your Mailbox!: Email was sent successfully!", "Required Field !: Select Cell Phone Carrier.", "Check Your Cell Phone!: SMS was sent successfully!",
                       "Updated!: Email Subject was updated successfully!", "Restored!: File has been restored to the Original."}, shown)
         Dim mail As String = Received("To: " & user)
         Assert.Contains("Subject: You have a package in your Mailbox", mail)
