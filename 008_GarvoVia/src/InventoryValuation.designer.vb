@@ -35,7 +35,7 @@ Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
     <Browsable(False)> _
     Public ReadOnly Property Section3() As CrystalDecisions.CrystalReports.Engine.Section
         Get
-            Return Me.ReportDefinition.Sections(0)
+            Return Me.ReportDefinition.Sections(2)
         End Get
     End Property
 
@@ -43,7 +43,7 @@ Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
     <Browsable(False)> _
     Public ReadOnly Property Section1() As CrystalDecisions.CrystalReports.Engine.Section
         Get
-            Return Me.ReportDefinition.Sections(1)
+            Return Me.ReportDefinition.Sections(0)
         End Get
     End Property
 
@@ -51,7 +51,7 @@ Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
     <Browsable(False)> _
     Public ReadOnly Property Section5() As CrystalDecisions.CrystalReports.Engine.Section
         Get
-            Return Me.ReportDefinition.Sections(2)
+            Return Me.ReportDefinition.Sections(4)
         End Get
     End Property
 
@@ -67,7 +67,7 @@ Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
     <Browsable(False)> _
     Public ReadOnly Property Section2() As CrystalDecisions.CrystalReports.Engine.Section
         Get
-            Return Me.ReportDefinition.Sections(4)
+            Return Me.ReportDefinition.Sections(1)
         End Get
     End Property
 
