@@ -307,8 +307,7 @@ Public Module DbSchema
     End Function
 
     ''' <summary>
-    ''' Tables not listed here, such as setup, integration and declared-value tables, are treated as
-    ''' VarChar.
+    ''' Tables not listed here, such as setup and integration tables, are treated as VarChar.
     ''' </summary>
     Public Function Get_SettingOleDbTypeByTableName(ByVal tableName As String) As System.Data.OleDb.OleDbType
         Select Case tableName
@@ -316,7 +315,7 @@ Public Module DbSchema
             Case tblCarriers, tblCarrierServices, tblCarrierOnOffValues, tblServiceOnOffValues
                 Return System.Data.OleDb.OleDbType.Boolean
 
-            Case tblCarrierPackagingValues, tblCarrierFeeValues, tblServiceFeeValues
+            Case tblCarrierPackagingValues, tblCarrierFeeValues, tblServiceFeeValues, tblCarrierDeclaredValues
                 Return System.Data.OleDb.OleDbType.Double
             Case Else
                 Return System.Data.OleDb.OleDbType.VarChar
@@ -333,9 +332,8 @@ Public Module DbSchema
         keyField2 = fldSettingID
         Try
             Select Case dtableName
-                ' The declared-value tables are not listed, so they return False even though
-                ' Get_DtableName can return one of them.
-                Case tblCarriers, tblCarrierSetupValues, tblCarrierOnOffValues, tblCarrierFeeValues, tblCarrierPackagingValues, tblCarrierIntegrationValues
+                ' CarrierDeclaredValues is also keyed by TypeID, which Update_CarrierSettings adds.
+                Case tblCarriers, tblCarrierSetupValues, tblCarrierOnOffValues, tblCarrierFeeValues, tblCarrierPackagingValues, tblCarrierIntegrationValues, tblCarrierDeclaredValues
                     keyField1 = fldCarrierID
                 Case tblCarrierServices, tblServiceOnOffValues, tblServiceFeeValues
                     keyField1 = fldServiceID

@@ -300,6 +300,7 @@ Public Module RaldeviaSetupDb
                     & ", CarrierPackagingValues.SettingID, PackagingItems.SettingName" _
                     & ", PackagingItems.Length, PackagingItems.Height, PackagingItems.Width" _
                     & ", PackagingItems.MaxLBs, PackagingItems.SettingDesc" _
+                    & ", CarrierPackagingValues.BaseCost, CarrierPackagingValues.SellPrice" _
                     & " FROM PackagingItems INNER JOIN (Carriers INNER JOIN CarrierPackagingValues" _
                     & " ON Carriers.CarrierID = CarrierPackagingValues.CarrierID)" _
                     & " ON PackagingItems.SettingID = CarrierPackagingValues.SettingID" _
@@ -386,7 +387,8 @@ Public Module RaldeviaSetupDb
                 CommonCode._Debug.Print_(New String() {"Updating: " & dtable.TableName})
                 tableSaved = False
                 ' Carriers and CarrierServices have a single key field. Every other table loaded
-                ' here has "Carrier" in its name and is saved with two key fields.
+                ' here has "Carrier" in its name and is saved with two key fields (CarrierDeclaredValues
+                ' with three).
                 If dtable.TableName = "Carriers" Or dtable.TableName = "CarrierServices" Then
                     'Group of tables that save the same way
                     tableSaved = Update_Carriers(dtable)
@@ -489,18 +491,20 @@ Public Module RaldeviaSetupDb
                 Select Case dtable.TableName
                     ' These tables store a cost and a price per setting, both typed by
                     ' settingType, instead of a single SettingValue.
-                    Case "CarrierPackagingValues", "CarrierFeeValues", "CarrierServiceFeeValues"
+                    Case "CarrierPackagingValues", "CarrierFeeValues", "CarrierServiceFeeValues", "CarrierDeclaredValues"
                         sql_Command &= "SET [BaseCost] = @p4, [SellPrice] = @p5 "
                     Case Else
                         sql_Command &= "SET [SettingValue] = @p1 "
                 End Select
                 ' Example: with keys A and B this ends in "Where [A] = @p2 And [B] = @p3".
                 sql_Command = sql_Command & "Where [" & keyField1 & "] = @p2 And [" & keyField2 & "] = @p3"
+                ' A declared value is kept per insurance type as well.
+                If dtable.TableName = "CarrierDeclaredValues" Then sql_Command &= " And [TypeID] = @p6"
                 CommonCode._Debug.Print_(New String() {sql_Command})
 
                 cmd = New System.Data.OleDb.OleDbCommand(sql_Command, dconn)
                 Select Case dtable.TableName
-                    Case "CarrierPackagingValues", "CarrierFeeValues", "CarrierServiceFeeValues"
+                    Case "CarrierPackagingValues", "CarrierFeeValues", "CarrierServiceFeeValues", "CarrierDeclaredValues"
                         cmd.Parameters.Add("@p4", settingType, fieldSize, "BaseCost")
                         cmd.Parameters.Add("@p5", settingType, fieldSize, "SellPrice")
                     Case Else
@@ -510,6 +514,7 @@ Public Module RaldeviaSetupDb
                 ' matching the order of the placeholders in the WHERE clause.
                 cmd.Parameters.Add("@p2", System.Data.OleDb.OleDbType.Integer, 4, keyField1).SourceVersion = DataRowVersion.Original
                 cmd.Parameters.Add("@p3", System.Data.OleDb.OleDbType.Integer, 4, keyField2).SourceVersion = DataRowVersion.Original
+                If dtable.TableName = "CarrierDeclaredValues" Then cmd.Parameters.Add("@p6", System.Data.OleDb.OleDbType.Integer, 4, "TypeID").SourceVersion = DataRowVersion.Original
 
                 dadapter.UpdateCommand = cmd
                 return_ = 0 < dadapter.Update(dtable)

@@ -98,22 +98,36 @@ Public Class DbCodeTests
                                    "INSERT INTO CarrierServices (CarrierID, ServiceName, ServiceTypeID, ServiceCode) VALUES (1, 'Priority', 1, 'P1')",
                                    "INSERT INTO CarrierServices (CarrierID, ServiceName, ServiceTypeID) VALUES (2, 'Old', 1)",
                                    "INSERT INTO CarrierSettings (SettingName) VALUES ('Account')",
-                                   "INSERT INTO CarrierSetupValues (CarrierID, SettingID, SettingValue) VALUES (1, 1, '123')"}
+                                   "INSERT INTO CarrierSetupValues (CarrierID, SettingID, SettingValue) VALUES (1, 1, '123')",
+                                   "INSERT INTO Carriers (CarrierName, Disabled, [3rdPartyIns]) VALUES ('UPS', False, False)",
+                                   "INSERT INTO PackagingItems (SettingName) VALUES ('Box')",
+                                   "INSERT INTO CarrierPackagingValues (CarrierID, SettingID, BaseCost, SellPrice) VALUES (3, 1, 1, 2)",
+                                   "INSERT INTO InsuranceTypes (TypeName) VALUES ('Declared')",
+                                   "INSERT INTO InsuranceTypes (TypeName) VALUES ('Collect')",
+                                   "INSERT INTO CarrierDeclaredValues (TypeID, CarrierID, SettingID, BaseCost, SellPrice) VALUES (1, 3, 1, 1, 2)",
+                                   "INSERT INTO CarrierDeclaredValues (TypeID, CarrierID, SettingID, BaseCost, SellPrice) VALUES (2, 3, 1, 1, 2)"}
             Assert.True(RaldeviaSetupDb.Execute_cmd(sql))
         Next
         Assert.True(RaldeviaSetupDb.Load_DataSet_Carriers())
         Assert.True(RaldeviaSetupDb.Load_DataSet_CarrierServices())
         Assert.True(RaldeviaSetupDb.Load_DataSet_CarrierSetupValues())
+        Assert.True(RaldeviaSetupDb.Load_DataSet_CarrierPackagingValues())
+        Assert.True(RaldeviaSetupDb.Load_DataSet_CarrierDeclaredValues())
         Dim carriers As DataTable = Nothing, services As DataTable = Nothing, values As DataTable = Nothing
+        Dim packaging As DataTable = Nothing, declared As DataTable = Nothing
         RaldeviaSetupDb.Get_DataTable("Carriers", carriers)
         RaldeviaSetupDb.Get_DataTable("CarrierServices", services)
         RaldeviaSetupDb.Get_DataTable("CarrierSetupValues", values)
+        RaldeviaSetupDb.Get_DataTable("CarrierPackagingValues", packaging)
+        RaldeviaSetupDb.Get_DataTable("CarrierDeclaredValues", declared)
         Assert.Single(services.Rows)
         Assert.Equal("FedEx|Priority|Air", String.Join("|", services.Rows(0)("CarrierName"), services.Rows(0)("ServiceName"), services.Rows(0)("ServiceTypeName")))
 
         carriers.Rows(0)("3rdPartyIns") = True
         services.Rows(0)("ServiceCode") = "P2"
         values.Rows(0)("SettingValue") = "456"
+        packaging.Rows(0)("SellPrice") = 2.5
+        declared.Select("TypeID = 1")(0)("SellPrice") = 4
         Assert.True(RaldeviaSetupDb.IsModified_SetupData())
         Assert.True(RaldeviaSetupDb.Save_DataSetChanges())
         Assert.False(RaldeviaSetupDb.IsModified_SetupData())
@@ -128,6 +142,11 @@ Public Class DbCodeTests
         Assert.True(RaldeviaSetupDb.Load_DataSet_Carriers())
         Assert.Equal("P2|456|True|False", String.Join("|", services.Rows(0)("ServiceCode"), values.Rows(0)("SettingValue"),
                                                       carriers.Rows(0)("3rdPartyIns"), carriers.Rows(1)("3rdPartyIns")))
+        ' A packaging price and a declared value of one insurance type are saved; the other type's value stays.
+        Assert.True(RaldeviaSetupDb.Load_DataSet_CarrierPackagingValues())
+        Assert.True(RaldeviaSetupDb.Load_DataSet_CarrierDeclaredValues())
+        Assert.Equal("2.5|4|2", String.Join("|", packaging.Rows(0)("SellPrice"), declared.Select("TypeID = 1")(0)("SellPrice"),
+                                            declared.Select("TypeID = 2")(0)("SellPrice")))
     End Sub
 
     <Fact>
