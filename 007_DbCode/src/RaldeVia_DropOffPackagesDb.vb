@@ -77,6 +77,7 @@ Public Module RaldeVia_DropOffPackagesDb
           ' matching row whose selected value is null counts as not found.
           If Not IsDBNull(dreader.Item(0)) Then retvalue = dreader.Item(0)
         End If
+        Close_dreader(dreader)
       Else
         Throw New ArgumentException(ermsg)
       End If
@@ -113,7 +114,7 @@ Public Module RaldeVia_DropOffPackagesDb
         Dim result As Boolean = False
 
         Dim sqlCmd As String = "Select 'Y' From DropOff_Packages Where ManifestDate = #" + _
-                                        mdate.ToString("d") + "# And CarrierName = '" + Replace(carriername, "'", "''") + "'"
+                                        CommonCode._Convert.Date2String(mdate) + "# And CarrierName = '" + Replace(carriername, "'", "''") + "'"
 
         result = is_exists(sqlCmd)
         Return result
@@ -124,7 +125,7 @@ Public Module RaldeVia_DropOffPackagesDb
         Dim result As Boolean = False
 
         Dim sqlCmd As String = "Select 'Y' From DropOff_Packages Where ManifestDate = #" + _
-                                        mdate.ToString("d") + "# And CarrierName = '" + Replace(carriername, "'", "''") _
+                                        CommonCode._Convert.Date2String(mdate) + "# And CarrierName = '" + Replace(carriername, "'", "''") _
                                         + "' And IsGround = " + isGround.ToString
 
         result = is_exists(sqlCmd)

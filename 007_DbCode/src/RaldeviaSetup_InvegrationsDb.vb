@@ -80,6 +80,7 @@ Public Module RaldeviaSetup_InvegrationsDb
             If dreader.Read Then
                 If Not IsDBNull(dreader.Item(0)) Then retvalue = dreader.Item(0)
             End If
+            Close_dreader(dreader)
         Else
             Throw New ArgumentException(msg2user)
         End If

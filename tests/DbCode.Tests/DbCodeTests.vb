@@ -169,6 +169,14 @@ Public Class DbCodeTests
         Assert.False(RaldeVia_DropOffPackagesDb.IsManifest_ClosedForTheDay(Today.AddDays(-1), "UPS"))
         Assert.True(RaldeVia_DropOffPackagesDb.IsManifest_ClosedForTheDay(Today, "FedEx", False))
         Assert.False(RaldeVia_DropOffPackagesDb.IsManifest_ClosedForTheDay(Today, "FedEx", True))
+        ' Where dates read day first, the manifest's day is still the same day.
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Try
+            Assert.True(RaldeVia_DropOffPackagesDb.IsManifest_ClosedForTheDay(Today, "UPS"))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
 
         Dim dreader As OleDbDataReader = Nothing
         Assert.True(RaldeVia_DropOffPackagesDb.Read_CustomerNames(dreader))
