@@ -145,7 +145,6 @@ Public Class EmailNotificationTests
         ' Sent with no carrier, the SMS form asks for one and stays open for it.
         UI.OnForm("SMS", Sub(f)
                              UI.Find(Of ComboBox)(f, "cmbCellCarrier").SelectedIndex = -1
-                             UI.Find(Of ComboBox)(f, "cmbCellCarrier").Text = String.Empty
                              UI.Find(Of MaskedTextBox)(f, "txtCellPhone").Text = phone
                              UI.Click(f, "cmdSendSMS")
                          End Sub, Nothing)
