@@ -262,7 +262,7 @@ Public Class ChangePassPhrase
     End Sub
 
     Private Sub txtAccount_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtAccount.TextChanged
-        If Not (passPraseRequest Is Nothing OrElse passPraseRequest.CertifiedIntermediary Is Nothing) Then cmdApply_UpdateCaption(CBool(passPraseRequest.CertifiedIntermediary.AccountID <> txtAccount.Text Or txtAccount.Text.Length = 0 Or passPraseRequest.CertifiedIntermediary.PassPhrase <> txtChangeFrom.Text Or txtChangeFrom.Text.Length = 0))
+        txtChangeFrom_TextChanged(sender, e)
     End Sub
 
     ''' <summary>
